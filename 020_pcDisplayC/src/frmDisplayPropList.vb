@@ -1,0 +1,54 @@
+Imports System.Windows
+Public Class frmDisplayPropList
+
+    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
+        Me.DialogResult = Windows.Forms.DialogResult.Cancel
+    End Sub
+
+    Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
+        If lstList.Items.Count < 1 Then Exit Sub
+        ' DialogResult stays unset, so the dialog stays open.
+        If lstList.SelectedIndex < 0 Then Exit Sub
+        Dim Temp As String = lstList.SelectedItem
+        Dim Str() As String
+        Str = Split(Temp, ",")
+        ' Index 2 is the refresh rate and 1 the colour depth, matching the Load order.
+        frmDisplayProp.comMonitor.SelectedItem = Str(2)
+        frmDisplayProp.comMonColor.SelectedItem = Str(1)
+        pAdaptProp2 = Temp
+
+        Me.DialogResult = Windows.Forms.DialogResult.OK
+    End Sub
+
+
+    Private Sub frmDisplayPropList_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim X, C, V As Integer
+
+        Call lstList.Items.Clear()
+
+        Dim AAA() As String = {"1900x1200", "1680x1050", "1600x1200", "1600x900", "1440x900", "1280x1024", "1152x864", "1024x768", "800x600"}
+
+        Dim Ac() As String = {"59Hz", "60Hz"}
+
+        Dim Bc() As String = {"트루 컬러(32비트)", "하이 컬러(16비트)", "256색"}
+
+        Dim AA, BB, CC As Integer
+        AA = AAA.Length
+        BB = Bc.Length
+        CC = Ac.Length
+
+        For X = 0 To CInt(AA - 1)
+            For C = 0 To BB - 1
+                For V = 0 To CC - 1
+                    ' Entries read "resolution,colour,refresh", 9 x 3 x 2 = 54 in all. No label
+                    ' may contain a comma, since OK splits on it.
+                    Call lstList.Items.Add(AAA(X) & "," & Bc(C) & "," & Ac(V))
+                Next V
+            Next C
+        Next X
+
+        ' Preselects only when pAdaptProp matches an entry's text exactly.
+        lstList.SelectedItem = pAdaptProp
+    End Sub
+
+End Class

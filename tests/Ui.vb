@@ -1,5 +1,8 @@
 Imports System.Reflection
 
+' Windows Forms under Mono is not safe across threads: one test at a time.
+<Assembly: Xunit.CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>Drives the forms as a user would: pumps messages and answers modal dialogs.</summary>
 Public Module Ui
 

@@ -33,6 +33,28 @@ Public Class frmMain
         mdiMain.Timer1.Enabled = True
     End Sub
 
+    Private Sub frmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim xLocation As New Point
+        '자식 폼은 언제나 사이즈의 센터에 위치 시키기
+        xLocation.X = Math.Round((mdiMain.Width - Me.Width) / 2)
+        xLocation.Y = Math.Round((mdiMain.Height - Me.Height) / 2)
+        Me.MdiParent = mdiMain
+        Me.Location = xLocation
+
+        vInputList = New ListBox
+        Dim vOK As Boolean = funOpenExamInfo()
+        If Not vOK = True Then
+            MsgBox("데이터 정보가 잘못되었습니다. 더이상 진행할 수 없습니다.", MsgBoxStyle.Critical, "오류")
+            mdiMain.Timer1.Enabled = True
+            Exit Sub
+        End If
+
+        '커서 그림은 마지막 글자 다음 칸에 위치
+        vCmdPoint = New Point(7, 0)
+        '첫 두 줄(버전, 저작권)만 남기고 프롬프트 줄은 vCMDDir 로 바뀜
+        vCMDTemp = Mid(txtCMD.Text, 1, InStrRev(txtCMD.Text, vbCrLf) - 1)
+    End Sub
+
     ''' <summary>
     ''' Loads pcwincmd.xml from the application folder into a DataSet and keeps the first table's
     ''' default view as vdgView. A missing file, bad XML or a file with no table throws here, so the

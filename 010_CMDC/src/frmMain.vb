@@ -180,9 +180,8 @@ Public Class frmMain
                     vFind = False
 
                     For ii = 0 To vrowCount - 1
-                        ' Rows are tested in view order. An earlier row whose options and soce
-                        ' match but whose dest differs wins over a later exact match. It shows its
-                        ' results text but does not set the answer index or the checked state.
+                        ' Rows are tested in view order; the first row whose options, soce and
+                        ' dest all match wins.
                         If (DeTagCheck(LCase(vdgView.Item(ii).Item("options").ToString)) = vOpt) _
                        And (DeTagCheck(LCase(vdgView.Item(ii).Item("soce").ToString)) = vS) _
                        And (DeTagCheck(LCase(vdgView.Item(ii).Item("dest").ToString)) = vStr) Then
@@ -210,20 +209,6 @@ Public Class frmMain
                             vAnsIndx = vdgView.Item(ii).Item("idx").ToString
                             vAnsidx = vAnsIndx
                             vAdminAns = vTmp
-                            Exit For
-
-                        ElseIf (DeTagCheck(LCase(vdgView.Item(ii).Item("options").ToString)) = vOpt) _
-                       And (DeTagCheck(LCase(vdgView.Item(ii).Item("soce").ToString)) = vS) _
-                       And (DeTagCheck(LCase(vdgView.Item(ii).Item("dest").ToString)) <> vStr) Then
-                            eResult = DeTagCheck(vdgView.Item(ii).Item("results").ToString) & vbCrLf
-                            If (vCmd = "net time") Then
-                                eResult = Replace(eResult, "#time", DateTime.Now.ToString("D"))
-                            End If
-                            eResult = Replace(eResult, "@@", DeTagCheck(LCase(vdgView.Item(ii).Item("soce").ToString)))
-                            eResult = Replace(eResult, "##", DeTagCheck(LCase(vdgView.Item(ii).Item("dest").ToString)))
-                            eResult = Replace(eResult, "@#", DeTagCheck(LCase(vdgView.Item(ii).Item("memorys").ToString)))
-
-                            vFind = True
                             Exit For
                         End If
                     Next ii

@@ -56,6 +56,9 @@ Public Class frmMain
         dt.Columns.Add("Value3")
 
 
+        ' The Hyper-V settings row frmProp reads: its six values joined with "|".
+        dt.Rows.Add(0, "Prop", "", "", "", "", "", "", "", "C:\Users\Public\Documents\Hyper-V\Virtual Hard Disks|C:\ProgramData\Microsoft\Windows\Hyper-V|NUMA 스패닝 허용|전체 화면으로 실행할 때만 가상 컴퓨터에서 사용|Ctrl+Alt+왼쪽 화살표|기본 자격 증명 허용", "", "", "", "")
+
         vdgView.Table = dt
 
         Dim DataInfo(lvLevel1.Columns.Count - 1) As String

@@ -1,6 +1,6 @@
 Public Class frmNew
     Private vStepN As Integer                                 '현제스탭
-    Private vSize As Point                                    '프레임크기
+    Private vSize As Point = New Point(616, 346)              '프레임크기
 
     Private Sub frmNew_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Me.Dispose()
@@ -313,11 +313,11 @@ Public Class frmNew
             vdgView.RowFilter = ""
         End If
         If vReturn = False Then
+            ' idx is one above the largest idx in use, so it stays unique after a delete.
+            Dim vIdx As Integer = Val(vdgView.Table.Compute("Max(idx)", "").ToString) + 1
             vdgView.Table.Rows.Add()
             vR = vdgView.Table.Rows.Count
-            ' idx equals the new row's position. For example, 3 existing rows become 4 after Add,
-            ' so idx is 3.
-            vdgView.Table.Rows(vR - 1)("idx") = vR - 1
+            vdgView.Table.Rows(vR - 1)("idx") = vIdx
             vdgView.Table.Rows(vR - 1)("part") = "가상 컴퓨터"
 
             vdgView.Table.Rows(vR - 1)("name") = vName        '이름
@@ -340,8 +340,8 @@ Public Class frmNew
             vbbb(0) = vName
             vbbb(1) = "꺼짐"
             Dim vBBB2 As New ListViewItem(vbbb, 2)
-            ' Tag holds the same row index, which links this list item back to its table row.
-            vBBB2.Tag = vR - 1
+            ' Tag holds the same idx, which links this list item back to its table row.
+            vBBB2.Tag = vIdx
             frmMain.lvLevel1.Items.Add(vBBB2)
         End If
 

@@ -1,7 +1,7 @@
 Public Class frmProp
 
-    Private vSize As Point
-    Private vLocation As Point
+    Private vSize As Point = New Point(503, 308)
+    Private vLocation As Point = New Point(4, 73)
     Private vDefault() As String
 
     Private Sub frmProp_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
@@ -147,11 +147,11 @@ Public Class frmProp
 
         '정보가 없으면 레코드 생성
         If vChk = False Then
+            ' idx is one above the largest idx in use, so it stays unique after a delete.
+            Dim vIdx As Integer = Val(vdgView.Table.Compute("Max(idx)", "").ToString) + 1
             vdgView.Table.Rows.Add()
             Dim vCntRow As Integer = vdgView.Table.Rows.Count
-            ' idx is the row's zero-based position after the add: with 5 existing rows the new row
-            ' gets idx 5.
-            vdgView.Table.Rows(vCntRow - 1)("idx") = vCntRow - 1
+            vdgView.Table.Rows(vCntRow - 1)("idx") = vIdx
             vdgView.Table.Rows(vCntRow - 1)("part") = "Prop"
             vdgView.Table.Rows(vCntRow - 1)("name") = ""
             vdgView.Table.Rows(vCntRow - 1)("Dir") = ""

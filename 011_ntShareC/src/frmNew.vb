@@ -1,7 +1,7 @@
 Public Class frmNew
 
     Dim vStepN As Integer               '현재 값
-    Dim vSize As Point
+    Dim vSize As New Point(599, 300)    '단계 화면 크기(버튼 위)
     Dim vPrevStep As Integer            '이전 값
 
     Private Sub frmNew_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
@@ -155,7 +155,7 @@ Public Class frmNew
         Dim v4 As String = ""
         Dim v5 As String = Trim(txtStep3Help.Text)      '설명
         Dim v7 As String
-        Dim vNo As Integer
+        Dim vNo, vIdx As Integer
 
         If rdoStep4A.Checked Then
             v7 = "Everyone|0,0,1|0,0,0"                  '보안
@@ -168,11 +168,13 @@ Public Class frmNew
             v7 = "Everyone|0,0,1|0,0,0"
         End If
 
+        ' The new row's idx is one past the highest idx in use (a stopped share leaves a gap, so the
+        ' row count may be an idx still in use), and the list item's Tag holds the same value so the
+        ' two stay linked.
+        vIdx = CInt(Val(vdgView.Table.Compute("Max(idx)", "").ToString)) + 1
         vdgView.Table.Rows.Add()
-        ' The new row's idx is its position in the table, and the list item's Tag holds the same
-        ' value so the two stay linked.
         vNo = vdgView.Table.Rows.Count
-        vdgView.Table.Rows(vNo - 1)("idx") = vNo - 1
+        vdgView.Table.Rows(vNo - 1)("idx") = vIdx
         vdgView.Table.Rows(vNo - 1)("part") = "공유"
         vdgView.Table.Rows(vNo - 1)("name") = vname
         vdgView.Table.Rows(vNo - 1)("img") = 2          '이미지
@@ -188,7 +190,7 @@ Public Class frmNew
         ' 2 matches the row's img value.
         Dim vt() As String = {vname, vdir, "Windows", "0", v5}
         Dim lvi As New ListViewItem(vt, 2)
-        lvi.Tag = vNo - 1
+        lvi.Tag = vIdx
         frmMain.lvlevel2.Items.Add(lvi)
     End Sub
 

@@ -211,7 +211,9 @@ Public Class frmProp
 
         If vAdmin = False Then
             ' When this changes the selection, SelectedIndexChanged stores the current grid into
-            ' the Tag of the entry being edited before the Tags are collected.
+            ' the Tag of the entry being edited before the Tags are collected. The selection is
+            ' cleared first, so that entry 0 being edited also changes it and is stored.
+            lvStep51.SelectedItems.Clear()
             lvStep51.Items(0).Selected = True
         End If
 
@@ -312,7 +314,9 @@ Public Class frmProp
         If (e.ColumnIndex = 1 Or e.ColumnIndex = 2) And e.RowIndex = 0 Then
             c = dgStep5.Rows(0).Cells(e.ColumnIndex).Value
             For i = 0 To dgStep5.Rows.Count - 1
-                dgStep5.Rows(i).Cells(e.ColumnIndex).Value = c
+                ' Mono raises CellValueChanged even for a value a cell already holds, which made row 0
+                ' re-enter here without end; a cell is set only when it changes, as .NET raises it.
+                If dgStep5.Rows(i).Cells(e.ColumnIndex).Value <> c Then dgStep5.Rows(i).Cells(e.ColumnIndex).Value = c
                 If e.ColumnIndex = 1 And c = True Then
                     dgStep5.Rows(i).Cells(2).Value = False
                 ElseIf e.ColumnIndex = 2 And c = True Then

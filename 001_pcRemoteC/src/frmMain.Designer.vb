@@ -1,5 +1,21 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmMain
     Inherits System.Windows.Forms.Form
+
+    'Form은 Dispose를 재정의하여 구성 요소 목록을 정리합니다.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Windows Form 디자이너에 필요합니다.
+    Private components As System.ComponentModel.IContainer
 
     'Windows Form 디자이너를 사용하여 수정할 수 있습니다.  
     '코드 편집기를 사용하여 수정하지 마십시오.
@@ -1611,4 +1627,78 @@ Partial Class frmMain
 
     End Sub
 
+    Friend WithEvents tabMain As System.Windows.Forms.TabControl
+    Friend WithEvents tabP1 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents btnP1Open As System.Windows.Forms.Button
+    Friend WithEvents btnP1SaveAs As System.Windows.Forms.Button
+    Friend WithEvents btnP1Save As System.Windows.Forms.Button
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents chkP1Cer As System.Windows.Forms.CheckBox
+    Friend WithEvents lblP1Msg As System.Windows.Forms.Label
+    Friend WithEvents txtP1User As System.Windows.Forms.TextBox
+    Friend WithEvents comP1IP As System.Windows.Forms.ComboBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents tabP2 As System.Windows.Forms.TabPage
+    Friend WithEvents chkP2Mon2 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
+    Friend WithEvents comP2Color As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents lblP2Size As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents tbarP2 As System.Windows.Forms.TrackBar
+    Friend WithEvents chkP2Mon As System.Windows.Forms.CheckBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox
+    Friend WithEvents tabP3 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox8 As System.Windows.Forms.PictureBox
+    Friend WithEvents comP3Keyboard As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents btnP3Detail As System.Windows.Forms.Button
+    Friend WithEvents chkP3Clip As System.Windows.Forms.CheckBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox6 As System.Windows.Forms.PictureBox
+    Friend WithEvents chkP3Print As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents btnP3Set As System.Windows.Forms.Button
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox7 As System.Windows.Forms.PictureBox
+    Friend WithEvents tabP4 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
+    Friend WithEvents panP4 As System.Windows.Forms.Panel
+    Friend WithEvents txtP4B As System.Windows.Forms.TextBox
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents txtP4A As System.Windows.Forms.TextBox
+    Friend WithEvents chkP4Program As System.Windows.Forms.CheckBox
+    Friend WithEvents PictureBox9 As System.Windows.Forms.PictureBox
+    Friend WithEvents tabP5 As System.Windows.Forms.TabPage
+    Friend WithEvents chkP5Recnn As System.Windows.Forms.CheckBox
+    Friend WithEvents chkP5Bitmap As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
+    Friend WithEvents panP5C As System.Windows.Forms.Panel
+    Friend WithEvents chkP5C6 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkP5C5 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkP5C4 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkP5C3 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkP5C2 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkP5C1 As System.Windows.Forms.CheckBox
+    Friend WithEvents comP5List As System.Windows.Forms.ComboBox
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox10 As System.Windows.Forms.PictureBox
+    Friend WithEvents tabP6 As System.Windows.Forms.TabPage
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents btnCnnOk As System.Windows.Forms.Button
+    Friend WithEvents btnHelp As System.Windows.Forms.Button
 End Class

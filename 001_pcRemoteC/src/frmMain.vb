@@ -59,11 +59,11 @@ Partial Public Class frmMain
     ''' Closing resumes mdiMain.Timer1 whatever the load result was. After a failed load the timer
     ''' is already enabled, so setting it again changes nothing.
     ''' </summary>
-    Private Sub frmMain_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub frmMain_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         mdiMain.Timer1.Enabled = True
     End Sub
 
-    Private Sub frmMain_Load(sender As Object, e As System.EventArgs)
+    Private Sub frmMain_Load(sender As Object, e As System.EventArgs) Handles Me.Load
         ' Centre offset is half the size difference. Math.Round with 0 digits rounds halves to
         ' even, so (1025 - 600) / 2 = 212.5 gives 212, while 213.5 gives 214. A form larger than
         ' mdiMain gets a negative offset.
@@ -89,5 +89,37 @@ Partial Public Class frmMain
             ' MsgBox is modal, so the timer only resumes after the user dismisses the error.
             mdiMain.Timer1.Enabled = True
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Sets the dialog's starting state: color, keyboard, server authentication, and the connection
+    ''' speed whose preset panel the 작업 환경 tab shows.
+    ''' </summary>
+    Private Function funOpenExamInfo() As Boolean
+        comP2Color.SelectedIndex = 2
+        comP3Keyboard.SelectedIndex = 2
+        comP5List.SelectedIndex = 6
+        comP6.SelectedIndex = 1
+        Return True
+    End Function
+
+    Private Sub btnCnnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCnnOk.Click
+        Me.Close()
+    End Sub
+
+    Private Sub chkP4Program_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkP4Program.CheckedChanged
+        panP4.Enabled = chkP4Program.Checked
+    End Sub
+
+    ''' <summary>
+    ''' Shows the preset panel of the chosen speed (panP5A-G in list order) in panP5A's place.
+    ''' </summary>
+    Private Sub comP5List_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles comP5List.SelectedIndexChanged
+        Dim vPanel() As Panel = {panP5A, panP5B, panP5C, panP5D, panP5E, panP5F, panP5G}
+        For a As Integer = 0 To vPanel.Length - 1
+            vPanel(a).Location = panP5A.Location
+            vPanel(a).Size = panP5A.Size
+            vPanel(a).Visible = (a = comP5List.SelectedIndex)
+        Next
     End Sub
 End Class

@@ -4,6 +4,10 @@ Public Class frmNewHost2
         Me.Dispose()
     End Sub
 
+    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
+        Me.Close()
+    End Sub
+
     Private Sub frmNewHost2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         txtName.Text = pName & "."
         txtIP.Text = "0.0.0.0"

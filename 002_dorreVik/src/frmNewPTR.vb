@@ -19,7 +19,7 @@ Public Class frmNewPTR
             If vIP4 = 0 Then
                 vAddr = "in-addr.arpa"
                 lblHost.Text = vIP
-                vIPR = Split(vIP, ".")
+                vIPR = Split(Microsoft.VisualBasic.Left(vIP, Len(vIP) - 1), ".")
                 Array.Reverse(vIPR)
                 txtName.Text = Join(vIPR, ".") & "." & vAddr
             Else

@@ -397,6 +397,10 @@ Public Class frmPropA
 
                         Dim cac As String
 
+                        For idx = 0 To cc - 1
+                            If csplit(idx) <> "" AndAlso Split(csplit(idx), "|")(1) = "NS(이름 서버)" Then csplit(idx) = ""
+                        Next
+
                         For idx = 0 To lc - 1
                             ' A "new" Tag marks a row appended as a new NS record. A numeric Tag
                             ' replaces the record at that position, and an empty Tag is skipped.
@@ -416,7 +420,7 @@ Public Class frmPropA
 
                     ' Records that were not edited, including non-NS ones, keep their original
                     ' order. New rows follow after them.
-                    mrd = Join(csplit, Chr(18))
+                    mrd = Join(csplit.Where(Function(c) c <> "").ToArray(), Chr(18))
 
                     If mrd <> "" Then
                         If khost <> "" Then mrd = mrd & Chr(18) & khost

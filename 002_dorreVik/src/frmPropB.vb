@@ -217,8 +217,8 @@ Public Class frmPropB
 
     Private Sub btnP3Add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnP3Add.Click
 
-        ' Set before the dialog opens: 0 for add, 2 for edit.
-        pEdit = 0
+        ' Set before the dialog opens: 1 for add, 3 for edit.
+        pEdit = 1
 
 
         frmPropNSEdit.ShowDialog(Me)
@@ -229,7 +229,7 @@ Public Class frmPropB
         If lvP3List.Items.Count > 0 Then
             If lvP3List.SelectedItems.Count > 0 Then
                 If lvP3List.SelectedItems(0).Tag.ToString <> "" Then
-                    pEdit = 2
+                    pEdit = 3
 
                     frmPropNSEdit.ShowDialog(Me)
                 End If
@@ -346,6 +346,9 @@ Public Class frmPropB
                     i = vRs.Length
                     vName = ""
                     If i > 0 Then     '문자열에는 없으나 라인에있는건. edit시른 new tag로 영역이 늘어남
+                        For j = 0 To i - 1
+                            If vRs(j) <> "" AndAlso Split(vRs(j), "|")(1) = "NS(이름 서버)" Then vRs(j) = ""
+                        Next
                         For j = 0 To lvP3List.Items.Count - 1
                             ' A numeric Tag overwrites its original slot, and "new" rows are
                             ' appended after the existing records. For example, Tag 2 replaces
@@ -360,7 +363,7 @@ Public Class frmPropB
                         Next
                         If vName <> "" Then vName = Microsoft.VisualBasic.Left(vName, Len(vName) - 1)
                     End If
-                    vName2 = Join(vRs, Chr(18))
+                    vName2 = Join(vRs.Where(Function(r) r <> "").ToArray(), Chr(18))
                     If vName2 <> "" Then
                         If vName <> "" Then
                             vName2 = vName2 & Chr(18) & vName

@@ -23,7 +23,7 @@ Public Class frmTab3P1P3
             ElseIf pKey(0) = "Ctrl" And pKey.Length > 2 Then
                 comKey.SelectedIndex = 1
                 comValue.SelectedItem = pKey(2)
-            ElseIf pKey(0) = "Alt" Then
+            ElseIf pKey(0) = "왼쪽 Alt" Then
                 comKey.SelectedIndex = 2
                 comValue.SelectedItem = pKey(2)
             End If

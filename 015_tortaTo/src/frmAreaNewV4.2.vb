@@ -1,14 +1,14 @@
 Partial Public Class frmAreaNewV4
     Inherits System.Windows.Forms.Form
 
-    Private Sub frmAreaNewV4_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub frmAreaNewV4_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Me.Dispose()
     End Sub
     ''' <summary>
     ''' All panels are stacked at the form origin and hidden, and only the first is then shown. Back
     ''' starts disabled because step 0 has nothing before it.
     ''' </summary>
-    Private Sub frmAreaNewV4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmAreaNewV4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Dim intI As Integer
         Dim intMaxStep As Integer
         Dim vpStepNo As System.Drawing.Point

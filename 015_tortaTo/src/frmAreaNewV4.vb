@@ -115,11 +115,11 @@ Partial Public Class frmAreaNewV4
     Friend WithEvents Label53 As System.Windows.Forms.Label
 
     ''' <summary>
-    ''' These fields start at their defaults: 0 for the Integers, (0, 0) for vSize and False for
+    ''' These fields start at their defaults: 0 for the Integers, the page size for vSize and False for
     ''' vHarf. Code that reads vStepN or vPrevStep before assigning them therefore sees 0, not 1.
     ''' </summary>
     Private vStepN As Integer
-    Private vSize As Point
+    Private vSize As Point = New Point(597, 320)
     Private vHarf As Boolean
     Private vPrevStep As Integer
 

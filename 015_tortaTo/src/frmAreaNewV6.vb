@@ -1,6 +1,6 @@
 Public Class frmAreaNewV6
     Dim vStepN As Integer
-    Dim vSize As Point
+    Dim vSize As Point = New Point(595, 320)
     Dim vPrevStep As Integer
     Private Sub frmAreaNewV6_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Me.Dispose()
@@ -86,7 +86,7 @@ Public Class frmAreaNewV6
                 Me.lblStep4IP2.Text = Me.lblStep4IP1.Text
 
                 Me.lblStep6IP.Text = vStr & "                /64"
-            Case 3
+            Case 4
                 ' The first line is the valid lifetime (D/E/F) and the second the preferred
                 ' lifetime (A/B/C), matching the order in lblStep6x.
                 Me.lblStep6Limit.Text = Me.nupdownStep5D.Value & "일 " & Me.nupdownStep5E.Value & "시간 " & Me.nupdownStep5F.Value & "분" & vbCrLf & _

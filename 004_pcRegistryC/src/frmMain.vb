@@ -185,6 +185,11 @@ Public Class frmMain
         Dim i, vCnt As Integer
         Dim vDirOld, vDirNew, vDirs() As String
         Dim vkey As Integer
+        ' Esc, or the name left unchanged, gives no label: nothing to rename.
+        If IsNothing(e.Label) Then
+            tvLeft.LabelEdit = False
+            Exit Sub
+        End If
         vlbl = e.Label
         Dim vOText As String = e.Node.Text
         vTNode = e.Node.Parent
@@ -366,6 +371,10 @@ Public Class frmMain
         Dim vlbl As String
         Dim vOText As String
         Dim vkey As Integer
+        If IsNothing(e.Label) Then
+            lvEx.LabelEdit = False
+            Exit Sub
+        End If
         vlbl = e.Label
         vCnt = lvEx.Items.Count
         ' 같은 이름이 있으면 return
@@ -442,7 +451,7 @@ Public Class frmMain
     End Sub
 
     ' 데이터 수정
-    Private Sub mnuEditEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuEditEdit.Click, cmnuEdit.Click
+    Private Sub mnuEditEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuEditEdit.Click, cmnuEdit.Click, mnuEditEdit2.Click
         Dim vType As String
         Dim vSel As Int32
         Dim vkey As Integer
@@ -456,6 +465,8 @@ Public Class frmMain
         vSel = lvEx.SelectedItems(0).Index
         vkey = lvEx.SelectedItems(0).Tag
         vType = lvEx.SelectedItems(0).SubItems(1).Text
+        ' 이진 데이터 수정 opens the binary editor whatever the kind.
+        If sender Is mnuEditEdit2 Then vType = "REG_BINARY"
         ' pRow and pidx pass the selected list position and idx to the edit dialogs.
         pRow = vSel
         pidx = vkey
@@ -1007,6 +1018,7 @@ Public Class frmMain
                 ' nothing until a new search is made.
                 vFindint = 0
                 pFindText = ""
+                vFind = ""
                 MsgBox("레지스트리에서 검색을 마쳤습니다.", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "레지스트리 편집기")
             End If
 

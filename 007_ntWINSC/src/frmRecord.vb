@@ -77,7 +77,8 @@ Public Class frmRecord
                        "", MsgBoxStyle.Exclamation, "WINS")
                 Exit Sub
             Else
-                pSeek = "ip='" & buf & "'"
+                If pSeek <> "" Then pSeek = pSeek & " and "
+                pSeek = pSeek & "ip='" & buf & "'"
             End If
 
             If chkP16.Checked = True Then
@@ -87,8 +88,6 @@ Public Class frmRecord
                     MsgBox("필터링할 레코드의 IP 주소를 입력하거나 IP 주소 필터를 비활성화하십시오." & _
                            "", MsgBoxStyle.Exclamation, "WINS")
                     Exit Sub
-                Else
-                    pSeek = "ip='" & buf & "'"
                 End If
             End If
         End If

@@ -3,7 +3,7 @@
 ''' </summary>
 Public Class frmNew
     Dim vStepN As Integer '//단계 넘버
-    Dim vSize As Point
+    Dim vSize As New Point(601, 320) '//단계 화면 크기(버튼 위)
     Dim vPrevStep As Integer
     Private Sub frmNew_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing 'Form 닫기전 이벤트
         Me.Dispose()

@@ -4,6 +4,139 @@ Imports System.Web
 Partial Public Class frmMain
     Inherits Form
 
+    Private Sub frmMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        mdiMain.Timer1.Enabled = True
+    End Sub
+
+    Private Sub frmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim vTable As New DataTable
+        Dim vNode As TreeNode
+        Dim i As Integer
+        '기능 목록 (항목 순서 = 기능 페이지 순서)
+        Dim vWeb() As String = {".NET 권한 부여 규칙", ".NET 사용자", ".NET 신뢰 수준", ".NET 역활", ".NET 오류 페이지", ".NET 전역화", ".NET 컴파일", _
+                                ".NET 프로필", "SMTP 전자 메일", "공급자", "세션 상태", "연결 문자열", "응용 프로그램 설정", "컴퓨터 키", "페이지 및 컨트롤", _
+                                "ASP", "HTTP 응답 헤더", "IP 주소 및 도메인 제한", "ISAPI 필터", "MIME 형식", "SSL 설정", "기본 문서", "디렉터리 검색", "로깅", "모듈", _
+                                "압축", "오류 페이지", "요청 필터링", "인증", "처리기 매핑", "츨력 캐시", "구성 편집기"}
+        Dim vFTP() As String = {"FTP IPv4 주소 및 도메인 제한", "FTP SSL 설정", "FTP 권한 부여 규칙", "FTP 디렉터리 검색", "FTP 로깅", "FTP 메세지", "FTP 방화벽 지원", _
+                                "FTP 사용자 격리", "FTP 요청 필터링", "FTP 인증", "FTP 현재 세션", "구성 편집기"}
+
+        '사이트 정보 테이블
+        vTable.Columns.Add("idx", GetType(Int32))
+        For Each vCol As String In New String() {"Part", "Site", "Group", "name", "State", "value1", "value2", "value3", "value4"}
+            vTable.Columns.Add(vCol)
+        Next
+        vdgView = New DataView(vTable)
+
+        '서버 > 응용 프로그램 풀, 사이트
+        vNode = tvLeft.Nodes.Add(My.Computer.Name, My.Computer.Name, 0, 0)
+        vNode.Nodes.Add("응용 프로그램 풀", "응용 프로그램 풀", 1, 1)
+        vNode.Nodes.Add("사이트", "사이트", 2, 2)
+
+        vclsWeb16 = New clsWeb16
+        proGrid16.SelectedObject = vclsWeb16
+
+        vMimeS = Split(".css|text/css" & vbCrLf & ".gif|image/gif" & vbCrLf & ".htm|text/html" & vbCrLf & ".html|text/html" & vbCrLf & _
+                       ".jpg|image/jpeg" & vbCrLf & ".js|application/x-javascript" & vbCrLf & ".png|image/png" & vbCrLf & _
+                       ".txt|text/plain" & vbCrLf & ".xml|text/xml" & vbCrLf, vbCrLf)
+
+        For i = 0 To vWeb.Length - 1
+            lvWeb.Items.Add(New ListViewItem(vWeb(i), i, lvWeb.Groups(IIf(i < 15, 0, IIf(i < 31, 1, 2)))))
+        Next
+        For i = 0 To vFTP.Length - 1
+            lvFTP.Items.Add(New ListViewItem(vFTP(i), i, lvFTP.Groups(IIf(i < 11, 0, 1))))
+        Next
+
+        subWebSiteAdd("Default Web Site", "")
+        tvLeft.ExpandAll()
+        tvLeft.SelectedNode = vNode
+    End Sub
+
+    Private Sub mnuFileClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuFileClose.Click
+        Me.Close()
+    End Sub
+
+    Private Sub tvLeft_AfterSelect(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles tvLeft.AfterSelect
+        panSub.Dock = DockStyle.None
+        panSub.Visible = False
+        panMain.Dock = DockStyle.Fill
+        panMain.Visible = True
+        lblTitle.Text = e.Node.Text
+
+        lvMain.Visible = (e.Node.Level = 0)
+        lvApp.Visible = (e.Node.Level = 1 And e.Node.Index = 0)
+        lvSite.Visible = (e.Node.Level = 1 And e.Node.Index = 1)
+        lvWeb.Visible = (e.Node.Tag = "web")
+        lvFTP.Visible = (e.Node.Tag = "ftp")
+        If lvSite.Visible Then subSiteList()
+    End Sub
+
+    Private Sub tvLeft_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles tvLeft.MouseUp
+        If e.Button <> Windows.Forms.MouseButtons.Right Then Exit Sub
+        Dim vNode As TreeNode = tvLeft.GetNodeAt(e.X, e.Y)
+        If IsNothing(vNode) Then Exit Sub
+
+        tvLeft.SelectedNode = vNode
+        If vNode.Level = 0 Then
+            cmenu.Show(tvLeft, e.Location)
+        ElseIf vNode.Tag = "web" Then
+            mnuweb.Show(tvLeft, e.Location)
+        ElseIf vNode.Tag = "ftp" Then
+            mnuftp.Show(tvLeft, e.Location)
+        ElseIf vNode.Index = 1 Then
+            dmenu.Show(tvLeft, e.Location)
+        End If
+    End Sub
+
+    Private Sub tvLeft_AfterLabelEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.NodeLabelEditEventArgs) Handles tvLeft.AfterLabelEdit
+        Dim vi As Integer
+        Dim vS() As String
+        tvLeft.LabelEdit = False
+        If IsNothing(e.Label) Then Exit Sub
+
+        If Trim(e.Label) = "" Then
+            MsgBox("사이트 이름을 지정해야 합니다.", MsgBoxStyle.Critical, "이름 바꾸기")
+            e.CancelEdit = True
+            Exit Sub
+        End If
+        For Each vNode As TreeNode In e.Node.Parent.Nodes
+            If vNode IsNot e.Node And vNode.Text = e.Label Then
+                MsgBox("이 이름을 가진 사이트가 이미 있습니다.", MsgBoxStyle.Critical, "이름 바꾸기")
+                e.CancelEdit = True
+                Exit Sub
+            End If
+        Next
+
+        '사이트의 행과 value1 의 이름 필드 (웹 9, FTP 7)
+        vdgView.RowFilter = "site='" & Replace(e.Node.Text, "'", "''") & "'"
+        Dim vRows(vdgView.Count - 1) As DataRow
+        For vi = 0 To vdgView.Count - 1
+            vRows(vi) = vdgView(vi).Row
+        Next
+        vdgView.RowFilter = ""
+        For Each vRow As DataRow In vRows
+            If vRow("name").ToString = "" Then
+                vS = Split(vRow("value1").ToString, "|")
+                If e.Node.Tag = "ftp" Then vS(7) = e.Label Else vS(9) = e.Label
+                vRow("value1") = Join(vS, "|")
+            End If
+            vRow("Site") = e.Label
+        Next
+        e.Node.Name = e.Label
+    End Sub
+
+    Private Sub lvWeb_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lvWeb.MouseUp
+        If e.Button = Windows.Forms.MouseButtons.Right Then
+            If lvWeb.SelectedItems.Count < 1 Then
+                mnuweb2Open.Visible = False
+                toolmnuweb2Open.Visible = False
+            Else
+                mnuweb2Open.Visible = True
+                toolmnuweb2Open.Visible = True
+            End If
+            mnuweb2.Show(lvWeb, New Point(e.X, e.Y))
+        End If
+    End Sub
+
 
     Private Sub lvFTP_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lvFTP.MouseDoubleClick
         Dim i As Integer

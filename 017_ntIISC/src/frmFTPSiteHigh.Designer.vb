@@ -17,15 +17,44 @@ Partial Class frmFTPSiteHigh
     'Windows Form 디자이너에 필요합니다.
     Private components As System.ComponentModel.IContainer
 
+    '참고: 다음 프로시저는 Windows Form 디자이너에 필요합니다.
+    '수정하려면 Windows Form 디자이너를 사용하십시오.  
+    '코드 편집기를 사용하여 수정하지 마십시오.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.proGrid = New System.Windows.Forms.PropertyGrid
+        Me.btnOk = New System.Windows.Forms.Button
+        Me.btnCancel = New System.Windows.Forms.Button
         Me.SuspendLayout()
+        '
+        'proGrid
+        '
+        Me.proGrid.Location = New System.Drawing.Point(12, 12)
+        Me.proGrid.Size = New System.Drawing.Size(459, 459)
+        Me.proGrid.Name = "proGrid"
+        '
+        'btnOk
+        '
+        Me.btnOk.Location = New System.Drawing.Point(315, 488)
+        Me.btnOk.Size = New System.Drawing.Size(75, 23)
+        Me.btnOk.Text = "확인"
+        Me.btnOk.Name = "btnOk"
+        '
+        'btnCancel
+        '
+        Me.btnCancel.Location = New System.Drawing.Point(396, 488)
+        Me.btnCancel.Size = New System.Drawing.Size(75, 23)
+        Me.btnCancel.Text = "취소"
+        Me.btnCancel.Name = "btnCancel"
         '
         'frmFTPSiteHigh
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 12.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(400, 300)
+        Me.ClientSize = New System.Drawing.Size(483, 523)
+        Me.Controls.Add(Me.proGrid)
+        Me.Controls.Add(Me.btnOk)
+        Me.Controls.Add(Me.btnCancel)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.MaximizeBox = False
         Me.MinimizeBox = False
@@ -33,6 +62,10 @@ Partial Class frmFTPSiteHigh
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
         Me.Text = "고급 설정"
         Me.ResumeLayout(False)
+        Me.PerformLayout()
 
     End Sub
+    Friend WithEvents proGrid As System.Windows.Forms.PropertyGrid
+    Friend WithEvents btnOk As System.Windows.Forms.Button
+    Friend WithEvents btnCancel As System.Windows.Forms.Button
 End Class

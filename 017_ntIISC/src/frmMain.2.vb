@@ -371,7 +371,7 @@ Partial Public Class frmMain
                     vStrItem &= Trim(txtWeb9Cer.Text) & Chr(19)
                     vStrItem &= Trim(txtWeb9B.Text)
 
-                Case 9
+                Case 10
                     '세션 상태
                     '0. 저장소
                     'rdoWeb11A, rdoWeb11B, rdoWeb11C, rdoWeb11D, comWeb11D, txtWeb11D, comWeb11E, txtWeb11E,

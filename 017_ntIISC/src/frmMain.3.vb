@@ -78,7 +78,7 @@ Partial Public Class frmMain
                             vValue &= "2" & "|"
                         End If
                         vValue &= Trim(comFTP5Day.SelectedIndex) & "|"
-                        vValue &= Trim(txtWeb23Size.Text) & "|"
+                        vValue &= Trim(txtFTP5Size.Text) & "|"
                         If chkFTP5Use.Checked Then
                             vValue &= "1" & "|"
                         Else

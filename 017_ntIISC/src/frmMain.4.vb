@@ -475,7 +475,7 @@ Partial Public Class frmMain
         frmFTP5Type.ShowDialog(Me)
     End Sub
 
-    Private Sub lvFTP10_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub lvFTP10_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lvFTP10.MouseUp
         If e.Button = Windows.Forms.MouseButtons.Right Then
             mnuFTP10Del.Visible = False
             mnuFTP10Edit.Visible = False
@@ -491,7 +491,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub mnuFTP10Use_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuFTP10Use_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuFTP10Use.Click
         If lvFTP10.Items.Count > 0 AndAlso lvFTP10.SelectedItems.Count > 0 Then
             Dim vState As String
             vState = lvFTP10.SelectedItems(0).SubItems(1).Text
@@ -847,7 +847,7 @@ Partial Public Class frmMain
 
     End Function
 
-    Private Sub mnuWeb32Add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuWeb32Add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuWeb32Add.Click
         pName = "1"
         pData = ""
         pData2 = ""
@@ -855,7 +855,7 @@ Partial Public Class frmMain
         vResult = frmWeb32Add.ShowDialog(Me)
     End Sub
 
-    Private Sub mnuWeb32Deny_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuWeb32Deny_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuWeb32Deny.Click
         pName = "3"
         pData = ""
         pData2 = ""
@@ -863,7 +863,7 @@ Partial Public Class frmMain
         vResult = frmWeb32Add.ShowDialog(Me)
     End Sub
 
-    Private Sub mnuWeb32Del_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuWeb32Del_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuWeb32Del.Click
         subLVWebDel(lvWeb32, "IP 주소 및 도메인 제한")
         If lvWeb32.Items.Count > 0 AndAlso lvWeb32.SelectedItems.Count > 0 Then
             Dim vresult As Integer

@@ -7,7 +7,7 @@ Partial Public Class frmMain
     Friend WithEvents mnuWeb32 As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents mnuWeb32Del As System.Windows.Forms.ToolStripMenuItem
 
-    Private Sub lvWeb32_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub lvWeb32_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lvWeb32.MouseUp
         ' Delete is hidden first on every right-click, so it cannot stay visible from an earlier
         ' click once nothing is selected. The menu opens at the cursor, since e.Location is
         ' relative to the list.

@@ -242,6 +242,8 @@ Partial Class frmMain
         Me.mnuWeb28Help = New ToolStripMenuItem
         Me.mnuWeb28HelpLine = New ToolStripMenuItem
         Me.mnuWeb32 = New ContextMenuStrip(Me.components)
+        Me.mnuWeb32Add = New ToolStripMenuItem
+        Me.mnuWeb32Deny = New ToolStripMenuItem
         Me.mnuWeb32Del = New ToolStripMenuItem
         Me.mnuFTP1 = New ContextMenuStrip(Me.components)
         Me.mnuFTP1Allow = New ToolStripMenuItem
@@ -1241,8 +1243,14 @@ Partial Class frmMain
         Me.mnuWeb28HelpLine.Name = "mnuWeb28HelpLine"
         Me.mnuWeb28HelpLine.Text = "온라인 도움말(&L)"
         'mnuWeb32
-        Me.mnuWeb32.Items.AddRange(New ToolStripItem() {Me.mnuWeb32Del})
+        Me.mnuWeb32.Items.AddRange(New ToolStripItem() {Me.mnuWeb32Add, Me.mnuWeb32Deny, Me.mnuWeb32Del})
         Me.mnuWeb32.Name = "mnuWeb32"
+        'mnuWeb32Add
+        Me.mnuWeb32Add.Name = "mnuWeb32Add"
+        Me.mnuWeb32Add.Text = "허용 항목 추가(&A)..."
+        'mnuWeb32Deny
+        Me.mnuWeb32Deny.Name = "mnuWeb32Deny"
+        Me.mnuWeb32Deny.Text = "거부 항목 추가(&D)..."
         'mnuWeb32Del
         Me.mnuWeb32Del.Name = "mnuWeb32Del"
         Me.mnuWeb32Del.Text = "제거(&R)"
@@ -3497,6 +3505,8 @@ Partial Class frmMain
     Friend WithEvents dmnuSiteAdd As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents dmnuRefresh As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuWeb32Add As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuWeb32Deny As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuFTP10 As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents mnuFTP10Use As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuFTP10Edit As System.Windows.Forms.ToolStripMenuItem

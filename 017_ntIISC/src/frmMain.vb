@@ -70,6 +70,17 @@ Partial Public Class frmMain
         If lvSite.Visible Then subSiteList()
     End Sub
 
+    '기능 페이지를 떠날 때 변경 내용 저장 확인
+    Private Sub tvLeft_BeforeSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewCancelEventArgs) Handles tvLeft.BeforeSelect
+        If IsNothing(tvLeft.SelectedNode) Then Exit Sub
+        If tvLeft.SelectedNode.Tag = "ftp" Then
+            subItemSaveFTP()
+        Else
+            subItemSaveWeb()
+        End If
+        vActiveidx = 0
+    End Sub
+
     Private Sub tvLeft_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles tvLeft.MouseUp
         If e.Button <> Windows.Forms.MouseButtons.Right Then Exit Sub
         Dim vNode As TreeNode = tvLeft.GetNodeAt(e.X, e.Y)
@@ -264,7 +275,7 @@ Partial Public Class frmMain
                                 rdoFTP5C.Checked = True
                             End If
                             comFTP5Day.SelectedIndex = Val(subtmp(4))
-                            txtWeb23Size.Text = subtmp(5)
+                            txtFTP5Size.Text = subtmp(5)
                             If Val(subtmp(6)) = 1 Then
                                 chkFTP5Use.Checked = True
                             Else
@@ -459,7 +470,7 @@ Partial Public Class frmMain
                                 panWeb9A.Enabled = True
                                 txtWeb9B.Enabled = False
                             Else
-                                rdoWeb9A.Checked = True
+                                rdoWeb9B.Checked = True
                                 panWeb9A.Enabled = False
                                 txtWeb9B.Enabled = True
                             End If
@@ -484,7 +495,7 @@ Partial Public Class frmMain
                             End If
                             txtWeb9Cer.Text = tempStr(6)
                             txtWeb9B.Text = tempStr(7)
-                        Case 9
+                        Case 10
                             If Val(tempStr(0)) = 0 Then
                                 rdoWeb11A.Checked = True
                             ElseIf Val(tempStr(0)) = 1 Then
@@ -501,20 +512,20 @@ Partial Public Class frmMain
                             txtWeb11D.Text = tempStr(2)
                             comWeb11E.Text = tempStr(3)
                             txtWeb11E.Text = tempStr(4)
-                            If Val(tempStr(4)) = 0 Then
+                            If Val(tempStr(5)) = 0 Then
                                 chkWeb11E.Checked = False
                             Else
                                 chkWeb11E.Checked = True
                             End If
-                            comWeb11Cook.SelectedIndex = Val(tempStr(5))
-                            txtweb11Cookname.Text = tempStr(6)
-                            txtweb11CookTime.Text = tempStr(7)
-                            If Val(tempStr(8)) = 0 Then
+                            comWeb11Cook.SelectedIndex = Val(tempStr(6))
+                            txtweb11Cookname.Text = tempStr(7)
+                            txtweb11CookTime.Text = tempStr(8)
+                            If Val(tempStr(9)) = 0 Then
                                 chkWeb11Cook.Checked = False
                             Else
                                 chkWeb11Cook.Checked = True
                             End If
-                            If Val(tempStr(9)) = 0 Then
+                            If Val(tempStr(10)) = 0 Then
                                 chkWeb11.Checked = False
                             Else
                                 chkWeb11.Checked = True
@@ -533,6 +544,7 @@ Partial Public Class frmMain
                             vclsWeb16.A11 = tempStr(9)
                             vclsWeb16.A12 = tempStr(10)
                             vclsWeb16.A13 = tempStr(11)
+                            proGrid16.Refresh()
                         Case 16
                             subWebListSet(lvWeb17, tempStr)
                         Case 17

@@ -8,10 +8,10 @@ Public Class frmWebBind
             Dim li As Integer, items As Integer
             Dim item As ListViewItem
             Dim itemInfo As String = pData
-            ' pData holds one row per Chr(17)-separated part, each row's columns split on "|";
+            ' pData holds one row per Chr(19)-separated part, each row's columns split on "|";
             ' "http||80|*|" gives five columns. An empty pData keeps the designer's default http
             ' row.
-            Dim itemsInfo As String() = Split(itemInfo, Chr(17))
+            Dim itemsInfo As String() = Split(itemInfo, Chr(19))
             Dim itemInfos As String()
 
             lvWebBind.Items.Clear()
@@ -91,10 +91,10 @@ Public Class frmWebBind
                 For ci = 0 To colCount - 1
                     liInfo = liInfo & lvWebBind.Items(li).SubItems(ci).Text & "|"
                 Next
-                ' Drops the trailing "|"; the Chr(17) after the last row is dropped the same way
+                ' Drops the trailing "|"; the Chr(19) after the last row is dropped the same way
                 ' below.
                 liInfo = Strings.Left(liInfo, Len(liInfo) - 1)
-                info = info & liInfo & Chr(17)
+                info = info & liInfo & Chr(19)
             Next
             info = Strings.Left(info, Len(info) - 1)
         End If

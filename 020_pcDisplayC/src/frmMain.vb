@@ -14,12 +14,12 @@ Public Class frmMain
     ''' </summary>
     Dim vSelMon As Integer
     Dim vLeft As Integer
-    Dim vUHV() As String
-    Dim vUname() As String
-    Dim vUSize() As String
-    Dim vUShow() As Integer
+    Dim vUHV(1) As String
+    Dim vUname(1) As String
+    Dim vUSize(1) As String
+    Dim vUShow(1) As Integer
     Dim vMulti As Integer
-    Dim vSizeOf As Point
+    Dim vSizeOf As New Point(163, 102)
     ''' <summary>
     ''' While False, the combo and checkbox handlers return at once, so filling the controls from
     ''' code does not change state.
@@ -33,7 +33,7 @@ Public Class frmMain
         AddHandler picMon2.MouseDown, AddressOf picMon2_MouseDown
     End Sub
 
-    Private Sub frmMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub frmMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         mdiMain.Timer1.Enabled = True
     End Sub
@@ -942,6 +942,15 @@ Public Class frmMain
         End If
     End Sub
 
+    Private Sub picMon1_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+
+        vMoveMon1 = True
+        vMoveMon1Point = e.Location
+
+        Me.Cursor = Cursors.SizeAll
+
+    End Sub
+
     Private Sub picMon1_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picMon1.MouseMove
 
         If vMoveMon1 Then
@@ -969,6 +978,15 @@ Public Class frmMain
             vLeft = 1
         End If
         subMonitorLocation()
+
+    End Sub
+
+    Private Sub picMon2_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+
+        vMoveMon2 = True
+        vMoveMon2Point = e.Location
+
+        Me.Cursor = Cursors.SizeAll
 
     End Sub
 

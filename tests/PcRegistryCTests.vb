@@ -127,12 +127,12 @@ Public Class PcRegistryCTests
                 Else
                     vDialog = Edit(Sub() f.mnuEditEdit.PerformClick(), vIn(i))
                 End If
-                Assert.Equal("frmEdit" & (i + 1), vDialog.Name)
+                Assert.Equal("frmEdit" & (i + 1), vDialog.GetType().Name)
                 Assert.Equal(vOut(i), Data(f, "새 값 #" & (i + 1)))
             Next
             ' 이진 데이터 수정 opens the binary editor whatever the kind.
             ClickValue(f, "새 값 #1")
-            Assert.Equal("frmEdit2", Edit(Sub() f.mnuEditEdit2.PerformClick(), "4142").Name)
+            Assert.Equal("frmEdit2", Edit(Sub() f.mnuEditEdit2.PerformClick(), "4142").GetType().Name)
             SelectKey(f, "HKEY_CURRENT_USER\Console")
             SelectKey(f, "HKEY_CURRENT_USER\Environment")
             Assert.Equal({"41 42", "0x000000ff (255)"}, {Data(f, "새 값 #1"), Data(f, "새 값 #3")})

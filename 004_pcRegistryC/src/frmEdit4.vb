@@ -1,46 +1,4 @@
+' QWORD 값 편집: frmEdit3 이 값의 종류(REG_QWORD)로 64비트를 다룬다.
 Public Class frmEdit4
-    Dim vHex As Boolean         ' txtData가 16진수인지
-
-    ' 선택된 값의 이름과 데이터: "0x0000000a (10)"의 괄호 안 10진수
-    Private Sub frmEdit4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim vStr As String
-        txtName.Text = frmMain.lvEx.Items(pRow).SubItems(0).Text
-        vStr = frmMain.lvEx.Items(pRow).SubItems(2).Text
-        vHex = False
-        txtData.Text = Replace(Mid(vStr, InStr(vStr, "(") + 1), ")", "")
-        subBase()
-    End Sub
-
-    ' 단위 바꾸기
-    Private Sub rdoHex_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdoHex.CheckedChanged
-        subBase()
-    End Sub
-
-    Private Sub subBase()
-        Dim vData As ULong = funData()
-        vHex = rdoHex.Checked
-        If vHex Then
-            txtData.MaxLength = 16
-            txtData.Text = vData.ToString("x")
-        Else
-            txtData.MaxLength = 20
-            txtData.Text = vData.ToString
-        End If
-    End Sub
-
-    Private Function funData() As ULong
-        Dim vData As ULong
-        If vHex Then
-            ULong.TryParse(txtData.Text, Globalization.NumberStyles.HexNumber, Nothing, vData)
-        Else
-            ULong.TryParse(txtData.Text, vData)
-        End If
-        funData = vData
-    End Function
-
-    Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
-        Dim vData As ULong = funData()
-        frmMain.lvEx.Items(pRow).SubItems(2).Text = "0x" & vData.ToString("x8") & " (" & vData & ")"
-        Me.DialogResult = Windows.Forms.DialogResult.OK
-    End Sub
+    Inherits frmEdit3
 End Class

@@ -1,13 +1,4 @@
+' REG_EXPAND_SZ 및 그 밖의 값 편집: 문자열 편집(frmEdit1)과 같다.
 Public Class frmEdit6
-
-    ' 선택된 값의 이름과 데이터
-    Private Sub frmEdit6_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        txtName.Text = frmMain.lvEx.Items(pRow).SubItems(0).Text
-        txtData.Text = frmMain.lvEx.Items(pRow).SubItems(2).Text
-    End Sub
-
-    Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
-        frmMain.lvEx.Items(pRow).SubItems(2).Text = txtData.Text
-        Me.DialogResult = Windows.Forms.DialogResult.OK
-    End Sub
+    Inherits frmEdit1
 End Class

@@ -1,6 +1,6 @@
 Public Class frmUserSet
-    Private vLocation As Point
-    Private vSize As System.Drawing.Point
+    Private vLocation As New Point(180, 136)
+    Private vSize As New System.Drawing.Point(378, 233)
 
     Private Sub frmUserSet_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
     End Sub

@@ -1,5 +1,3 @@
-Imports System.Reflection
-Imports Xunit
 Imports Cmd = CMDC
 
 Public Class CMDCTests

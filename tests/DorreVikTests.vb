@@ -1,5 +1,3 @@
-Imports System.Reflection
-Imports Xunit
 Imports Dns = dorreVik
 
 Public Class DorreVikTests

@@ -1,4 +1,3 @@
-Imports Xunit
 Imports Launcher = qualaNia
 
 Public Class LauncherTests
@@ -17,7 +16,9 @@ Public Class LauncherTests
             Assert.Equal(20, vForm.lvMain.Items.Count)
             Dim vAll As New List(Of String)(vForm.lvMain.Items.Cast(Of ListViewItem)().Select(Function(i) CStr(i.Tag)))
             Assert.Contains("pcNetworkC", vAll)
-            Assert.True(vAll.All(Function(n) n <> ""))
+            ' Every program the list names stands beside the launcher, so 에뮬레이터 실행 finds it.
+            Dim vFolder As String = IO.Path.GetDirectoryName(GetType(Launcher.frmMain).Assembly.Location)
+            Assert.Empty(vAll.Where(Function(n) Not IO.File.Exists(IO.Path.Combine(vFolder, n & ".exe"))))
 
             vForm.comKind.SelectedIndex = 1
             Dim vPC = vForm.lvMain.Items.Cast(Of ListViewItem)().Select(Function(i) CStr(i.Tag)).ToList()

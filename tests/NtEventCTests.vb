@@ -1,5 +1,3 @@
-Imports System.Reflection
-Imports Xunit
 Imports Evt = ntEventC
 
 Public Class NtEventCTests

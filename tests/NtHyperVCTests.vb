@@ -1,4 +1,3 @@
-Imports Xunit
 Imports Hv = ntHyperVC
 
 Public Class NtHyperVCTests

@@ -1,5 +1,3 @@
-Imports System.Reflection
-Imports Xunit
 Imports Iis = ntIISC
 
 Public Class NtIISCTests

@@ -1,5 +1,3 @@
-Imports System.Reflection
-Imports Xunit
 Imports Pgm = ntProgramC
 
 Public Class NtProgramCTests

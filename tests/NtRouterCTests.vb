@@ -1,4 +1,3 @@
-Imports Xunit
 Imports Rt = ntRouterC
 
 Public Class NtRouterCTests

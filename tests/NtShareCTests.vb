@@ -1,4 +1,3 @@
-Imports Xunit
 Imports Nt = ntShareC
 
 Public Class NtShareCTests

@@ -1,4 +1,3 @@
-Imports Xunit
 Imports Wins = ntWINSC
 
 Public Class NtWINSCTests

@@ -1,4 +1,3 @@
-Imports Xunit
 Imports Dk = pcDiskmgrC
 
 Public Class PcDiskmgrCTests

@@ -1,5 +1,3 @@
-Imports System.Reflection
-Imports Xunit
 Imports Dsp = pcDisplayC
 
 Public Class PcDisplayCTests

@@ -1,5 +1,3 @@
-Imports System.Reflection
-Imports Xunit
 Imports Dm = pcDriverMgrC
 
 Public Class PcDriverMgrCTests

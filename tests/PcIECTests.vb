@@ -1,4 +1,3 @@
-Imports Xunit
 Imports IEC = pcIEC
 
 Public Class PcIECTests

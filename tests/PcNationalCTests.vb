@@ -1,5 +1,3 @@
-Imports System.Globalization
-Imports Xunit
 Imports Nat = pcNationalC
 
 Public Class PcNationalCTests

@@ -1,4 +1,3 @@
-Imports Xunit
 Imports Net = pcNetworkC
 
 Public Class PcNetworkCTests

@@ -1,5 +1,3 @@
-Imports System.Reflection
-Imports Xunit
 Imports Reg = pcRegistryC
 
 Public Class PcRegistryCTests

@@ -1,4 +1,3 @@
-Imports Xunit
 Imports Rdc = pcRemoteC
 
 Public Class PcRemoteCTests

@@ -1,4 +1,3 @@
-Imports Xunit
 Imports Sys = pcSysInfoC
 
 Public Class PcSysInfoCTests

@@ -1,5 +1,3 @@
-Imports System.Reflection
-Imports Xunit
 Imports Ua = pcUserAddC
 
 Public Class PcUserAddCTests

@@ -1,5 +1,3 @@
-Imports System.Reflection
-Imports Xunit
 Imports Dhcp = tortaTo
 
 Public Class TortaToTests

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ' Windows Forms under Mono is not safe across threads: one test at a time.
 <Assembly: Xunit.CollectionBehavior(DisableTestParallelization:=True)>
 

@@ -13,6 +13,8 @@ Public Class frmMain
     Dim vAnsidx, vAdminAns As String
     Dim vCmdPoint As Point
     Dim vRPoint As Integer
+    ' True from Enter until the next Up or Down: the command just run is not yet recalled.
+    Dim vNewCmd As Boolean
 
     Public Sub New()
         InitializeComponent()
@@ -101,6 +103,7 @@ Public Class frmMain
             If vTmp <> "" Then
                 vInputList.Items.Add(vTmp)
                 vInputList.SelectedIndex = vInputList.Items.Count - 1
+                vNewCmd = True
                 ' Collapses runs of up to four spaces into one. For example, four spaces become
                 ' two after the first Replace and one after the second. A run of five or more
                 ' still leaves an empty token, and that token counts toward itmCnt.
@@ -295,15 +298,16 @@ Public Class frmMain
             End If
         ElseIf e.KeyCode = Keys.Up Then
             If vInputList.Items.Count > 0 Then
-                ' With no selection (index -1) Up does nothing. At index 0 it shows the first
-                ' entry again.
-                If vInputList.SelectedIndex <> 0 Then
+                ' With no selection (index -1) Up does nothing. After Enter it shows the command
+                ' just run; at index 0 it shows the first entry again.
+                If vInputList.SelectedIndex <> 0 And Not vNewCmd Then
                     If vInputList.SelectedIndex > 0 Then
                         vInputList.SelectedIndex = vInputList.SelectedIndex - 1
                     Else
                         Exit Sub
                     End If
                 End If
+                vNewCmd = False
                 ' Setting txtInput.Text also raises TextChanged, which rebuilds txtCMD before the
                 ' lines below rebuild it again.
                 txtInput.Text = vInputList.Items.Item(vInputList.SelectedIndex).ToString
@@ -332,6 +336,7 @@ Public Class frmMain
                         Exit Sub
                     End If
                 End If
+                vNewCmd = False
                 txtInput.Text = vInputList.Items.Item(vInputList.SelectedIndex).ToString
                 txtInput.SelectionStart = Len(txtInput.Text)
                 eResult = vCMDDir & txtInput.Text

@@ -376,22 +376,56 @@ Public Class TortaToTests
         End Try
     End Sub
 
-    ' A deleted row stays counted, so the next scope gets an idx of its own and its own properties.
+    Private Sub Reserve(ByVal vMain As Dhcp.frmMain, ByVal vScope As String, ByVal vName As String, ByVal vIP As String)
+        Select_(vMain, "IPv4", "범위 [" & vScope & "]", "예약")
+        Modal(Sub() vMain.jmenuProm.PerformClick(),
+              Sub(f)
+                  Dim r = CType(f, Dhcp.frmReserve)
+                  r.txtName.Text = vName : r.txtIP.Text = vIP : r.txtMac.Text = "00-11-22-33-44-55"
+                  r.btnOk.PerformClick()
+              End Sub)
+    End Sub
+
+    ' Deleted rows stay counted, so each scope, reservation and filter added after deletes gets an
+    ' idx of its own, and its 속성 opens its own data.
     <Fact>
-    Public Sub ScopeAddedAfterADeleteKeepsItsOwnData()
+    Public Sub RowsAddedAfterDeletesKeepTheirOwnData()
         Dim vMain = Start()
         Try
             NewScopeV4(vMain, "A", "10.3.0.1", "10.3.0.9")
             NewScopeV4(vMain, "B", "10.4.0.1", "10.4.0.9")
+            Reserve(vMain, "10.4.0.1", "P1", "10.4.0.5")
+            Reserve(vMain, "10.4.0.1", "P2", "10.4.0.6")
             Select_(vMain, "IPv4", "범위 [10.3.0.1]")
             MsgAnswer(Sub() vMain.dmenuDel.PerformClick(), DialogResult.Yes)
+            Select_(vMain, "IPv4", "범위 [10.4.0.1]", "예약")
+            vMain.lvLevel5.Items(0).Selected = True
+            MsgAnswer(Sub() vMain.kmenuDel.PerformClick(), DialogResult.Yes)
+
             NewScopeV4(vMain, "C", "10.5.0.1", "10.5.0.9")
-            Assert.NotEqual(Node(vMain, "IPv4", "범위 [10.4.0.1]").Name, Node(vMain, "IPv4", "범위 [10.5.0.1]").Name)
+            Reserve(vMain, "10.4.0.1", "P3", "10.4.0.7")
+            Select_(vMain, "IPv4", "필터", "거부")
+            Modal(Sub() vMain.fmenuFilter.PerformClick(),
+                  Sub(f)
+                      CType(f, Dhcp.frmFilterMac).txtMac.Text = "AA-BB-CC-DD-EE-FF"
+                      CType(f, Dhcp.frmFilterMac).btnOk.PerformClick()
+                  End Sub)
+            Dim vIdx = Dhcp.modName.vdgView.Table.Select().Select(Function(r) r("idx").ToString).ToArray()
+            Assert.Equal(vIdx.Length, vIdx.Distinct().Count)
+
             Select_(vMain, "IPv4", "범위 [10.5.0.1]")
             Modal(Sub() vMain.dmenuProp.PerformClick(),
                   Sub(f)
                       Assert.Equal("C", CType(f, Dhcp.frmAreaPropV4).txtName.Text)
                       CType(f, Dhcp.frmAreaPropV4).btnCancel.PerformClick()
+                  End Sub)
+            Select_(vMain, "IPv4", "범위 [10.4.0.1]", "예약")
+            Assert.Equal({"[10.4.0.6] P2", "[10.4.0.7] P3"}, Texts(vMain.lvLevel5))
+            vMain.lvLevel5.Items(1).Selected = True
+            Modal(Sub() vMain.kmenuProp.PerformClick(),
+                  Sub(f)
+                      Assert.Equal("P3", CType(f, Dhcp.frmReserve).txtName.Text)
+                      f.Close()
                   End Sub)
         Finally
             Finish()

@@ -78,10 +78,11 @@ Partial Class frmMain
     End Function
 
     '--> 행 삭제. 삭제한 행을 테이블에 남겨 두어야 행 수로 매기는 새 idx가 겹치지 않는다.
+    '    새로 더한 행은 Delete가 테이블에서 빼 버리므로 그 행만 먼저 확정한다.
     Private Sub subRowDel(ByVal vFilter As String)
-        vdgView.Table.AcceptChanges()
         vdgView.RowFilter = vFilter
         Do While vdgView.Count > 0
+            vdgView(0).Row.AcceptChanges()
             vdgView(0).Delete()
         Loop
         vdgView.RowFilter = ""

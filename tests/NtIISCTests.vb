@@ -170,6 +170,36 @@ Public Class NtIISCTests
         End Try
     End Sub
 
+    ' Starting or restarting a site checks that site's own binding, by the rule adding uses.
+    <Fact>
+    Public Sub StartingASiteChecksItsOwnBinding()
+        Dim f = Start()
+        Try
+            AddWeb(f, "Shop", "8080")
+            Dim vShop = Site(f, "Shop")
+            f.tvLeft.SelectedNode = vShop
+            f.mnuwebWeb3.PerformClick()
+            f.tvLeft.SelectedNode = vShop
+            f.mnuwebWeb2.PerformClick()
+            Assert.Equal(3, vShop.ImageIndex)
+            Assert.Equal("시작됨(http)", SiteRow(f, "Shop").SubItems(2).Text)
+
+            AddWeb(f, "Shop2", "8080")
+            Dim vShop2 = Site(f, "Shop2")
+            f.tvLeft.SelectedNode = vShop2
+            f.mnuwebWeb1.PerformClick()
+            Assert.Equal(4, vShop2.ImageIndex)
+
+            AddFTP(f, "Ftp1")
+            Dim vFtp = Site(f, "Ftp1")
+            f.tvLeft.SelectedNode = vFtp
+            f.mnuftpSite1.PerformClick()
+            Assert.Equal(3, vFtp.ImageIndex)
+        Finally
+            EndAll()
+        End Try
+    End Sub
+
     <Fact>
     Public Sub AddsAWebSiteMarkingAConflictAndAnFTPSite()
         Dim f = Start()
@@ -344,6 +374,14 @@ Public Class NtIISCTests
         Try
             AddFTP(f, "Ftp1")
             Dim n = Site(f, "Ftp1")
+            OpenFeature(f, n, 1)
+            Assert.False(f.chkFTP2E.Checked)
+            Assert.Throws(Of Exception)(Sub() MsgAnswer(Sub() f.tvLeft.SelectedNode = f.tvLeft.Nodes(0))) ' untouched: nothing to ask
+            OpenFeature(f, n, 1)
+            f.chkFTP2E.Checked = True
+            LeaveAndReopen(f, n, 1)
+            Assert.True(f.chkFTP2E.Checked)
+
             OpenFeature(f, n, 0)
             Dialog(Nothing, f.mnuFTP1Allow, Sub(d) Fill(d, "txtIPA=10.0.0.2"))
             LeaveAndReopen(f, n, 0)

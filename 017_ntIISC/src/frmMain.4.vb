@@ -526,13 +526,11 @@ Partial Public Class frmMain
 
         Dim vidx As Integer, vi As Integer, vItemcnt As Integer, vsite_idx As Integer
         Dim vnode As TreeNode = tvLeft.SelectedNode, vsite As String
-        ' Val returns 0 for a non-numeric Tag. No row then matches in funBindCheck, and the site
-        ' is shown as started.
         vsite_idx = Val(vnode.Tag)
         vsite = vnode.Text
         Dim vbc As Integer
         Dim vba As String
-        vbc = funBindCheck(vsite_idx)
+        vbc = funBindCheck(vsite)
         If vbc = 4 Then
             vba = "충돌됨"
         ElseIf vbc = 5 Then  ' 5 중지
@@ -623,7 +621,7 @@ Partial Public Class frmMain
 
         Dim vbc As Integer
         Dim vba As String
-        vbc = funBindCheck(vsite_idx)
+        vbc = funBindCheck(vsite)
         If vbc = 4 Then
             vba = "충돌됨"
         ElseIf vbc = 5 Then  ' 5 중지
@@ -669,7 +667,7 @@ Partial Public Class frmMain
 
         Dim vbc As Integer
         Dim vba As String
-        vbc = funBindCheck(vsite_idx)
+        vbc = funBindCheck(vsite)
         If vbc = 4 Then
             vba = "충돌됨"
         ElseIf vbc = 5 Then  ' 5 중지
@@ -713,7 +711,7 @@ Partial Public Class frmMain
 
         Dim vbc As Integer
         Dim vba As String
-        vbc = funBindCheck(vsite_idx)
+        vbc = funBindCheck(vsite)
         If vbc = 4 Then
             vba = "충돌됨"
         ElseIf vbc = 5 Then  ' 5 중지
@@ -783,7 +781,8 @@ Partial Public Class frmMain
     ''' returns 3 when no conflict is found and 4 when another site's binding collides. The image
     ''' list order must therefore match these codes.
     ''' </summary>
-    Private Function funBindCheck(ByVal vidx As Integer) As Integer
+    Private Function funBindCheck(ByVal vsite As String) As Integer
+        Dim vidx As Integer
         Dim sValue As String = ""
         Dim vcnt1, vcnt3, idx As Integer
         Dim vBind As Boolean = False
@@ -793,10 +792,11 @@ Partial Public Class frmMain
 
         ' This clears vdgView's filter before returning. Callers must call it before setting their
         ' own RowFilter, or their filter is lost.
-        vdgView.RowFilter = "(part='web' or part='ftp') and idx=" & vidx
+        vdgView.RowFilter = "(part='web' or part='ftp') and site='" & Replace(vsite, "'", "''") & "' and name=''"
         If vdgView.Count > 0 Then
+            vidx = vdgView(0)("idx")
             sValue = vdgView(0)("value2").ToString
-            ' value2 is split on "|". Fields 0, 2 and 3 are compared below, so a non-empty value2
+            ' value2 is split on "|". Fields 0 to 3 are compared below, so a non-empty value2
             ' must hold at least four fields.
             ar_src = Split(sValue, "|")
         Else
@@ -820,7 +820,7 @@ Partial Public Class frmMain
                     If ar_tar.Length > 1 AndAlso ar_src(0) = ar_tar(0) Then  'link
                         'IPv4 IPv6
                         If ar_src(3) = "*" Or ar_tar(3) = "*" Then
-                            If ar_src(3) = ar_tar(3) Then
+                            If ar_src(2) = ar_tar(2) And ar_src(1) = ar_tar(1) Then
                                 vBind = True
                                 vState = 4
                                 ' The first conflict found decides the result, so the remaining
@@ -828,9 +828,8 @@ Partial Public Class frmMain
                                 Exit For
                             End If
                         Else
-                            ' Without "*", fields 3 and 2 must both match. "a|b|c|d" against
-                            ' "a|q|c|d" conflicts, but "a|b|c|d" against "a|b|e|d" does not.
-                            If ar_src(3) = ar_tar(3) And ar_src(2) = ar_tar(2) Then
+                            ' Without "*", fields 3, 2 and 1 must all match, as when a site is added.
+                            If ar_src(3) = ar_tar(3) And ar_src(2) = ar_tar(2) And ar_src(1) = ar_tar(1) Then
                                 vBind = True
                                 vState = 4 ' 충돌됨
                                 Exit For

@@ -234,7 +234,7 @@ Partial Public Class frmMain
                             Else
                                 rdoFTP2C.Checked = True
                             End If
-                            If Val(tempStr(2)) = 0 Then
+                            If Val(tempStr(2)) = 1 Then
                                 chkFTP2E.Checked = True
                             Else
                                 chkFTP2E.Checked = False

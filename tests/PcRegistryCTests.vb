@@ -128,12 +128,14 @@ Public Class PcRegistryCTests
                 Assert.Equal("frmEdit" & (i + 1), vDialog.GetType().Name)
                 Assert.Equal(vOut(i), Data(f, "새 값 #" & (i + 1)))
             Next
-            ' 이진 데이터 수정 opens the binary editor whatever the kind.
-            ClickValue(f, "새 값 #1")
-            Assert.Equal("frmEdit2", Edit(Sub() f.mnuEditEdit2.PerformClick(), "4142").GetType().Name)
+            ' 이진 데이터 수정 takes new bytes for a binary value; 확인 on a DWORD leaves its data as it was.
+            ClickValue(f, "새 값 #2")
+            Edit(Sub() f.mnuEditEdit2.PerformClick(), "4142")
+            ClickValue(f, "새 값 #3")
+            Modal(Sub() f.mnuEditEdit2.PerformClick(), Sub(d) DirectCast(Ctl(d, "btnOk"), Button).PerformClick())
             SelectKey(f, "HKEY_CURRENT_USER\Console")
             SelectKey(f, "HKEY_CURRENT_USER\Environment")
-            Assert.Equal({"41 42", "0x000000ff (255)"}, {Data(f, "새 값 #1"), Data(f, "새 값 #3")})
+            Assert.Equal({"41 42", "0x000000ff (255)"}, {Data(f, "새 값 #2"), Data(f, "새 값 #3")})
         Finally
             Finish()
         End Try

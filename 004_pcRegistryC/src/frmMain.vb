@@ -465,8 +465,7 @@ Public Class frmMain
         vSel = lvEx.SelectedItems(0).Index
         vkey = lvEx.SelectedItems(0).Tag
         vType = lvEx.SelectedItems(0).SubItems(1).Text
-        ' 이진 데이터 수정 opens the binary editor whatever the kind.
-        If sender Is mnuEditEdit2 Then vType = "REG_BINARY"
+        ' 이진 데이터 수정 too opens the editor of the value's kind, so its data stays in that kind.
         ' pRow and pidx pass the selected list position and idx to the edit dialogs.
         pRow = vSel
         pidx = vkey

@@ -7,22 +7,15 @@ Public Class frmStep10
     Dim vDel As Boolean
 
     Private Sub frmStep10_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        If pStepB = False Then
-            vIdx = CInt(Val(frmMain.lblMainidx.Text))
-        Else
-            vIdx = CInt(Val(frmStep7.lblMainidx.Text))
-        End If
+        vIdx = funStepIdx()
     End Sub
 
     '--> 닫힐 때 계정 변경(frmStep7)으로 돌아감, 삭제했으면 frmStep7 을 닫음(frmMain 이 보임)
     Private Sub frmStep10_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        If pStepB = False Then
-            frmMain.Show()
-        ElseIf vDel = True Then
+        If pStepB = True And vDel = True Then
             frmStep7.Close()
         Else
-            frmStep7.subUserSet(vIdx)
-            frmStep7.Show()
+            subStepBack(vIdx)
         End If
     End Sub
 

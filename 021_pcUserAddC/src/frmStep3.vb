@@ -6,11 +6,7 @@ Public Class frmStep3
     Dim vIdx As Integer
 
     Private Sub frmStep3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        If pStepB = False Then
-            vIdx = CInt(Val(frmMain.lblMainidx.Text))
-        Else
-            vIdx = CInt(Val(frmStep7.lblMainidx.Text))
-        End If
+        vIdx = funStepIdx()
         For i As Integer = 0 To imgList.Images.Count - 1
             lvPic.Items.Add(CStr(i + 1), i)
         Next
@@ -18,23 +14,13 @@ Public Class frmStep3
 
     '--> 닫힐 때 계정 변경(frmStep7)으로 돌아감
     Private Sub frmStep3_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        If pStepB = False Then
-            frmMain.Show()
-        Else
-            frmStep7.subUserSet(vIdx)
-            frmStep7.Show()
-        End If
+        subStepBack(vIdx)
     End Sub
 
     '--> 선택한 사진(0-7)으로 변경
     Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
         If lvPic.SelectedItems.Count = 0 Then Exit Sub
-        pdgUser.RowFilter = "idx=" & vIdx
-        If pdgUser.Count > 0 Then
-            pdgUser(0).Item("Pic") = lvPic.SelectedItems(0).Index
-            pdgUser(0).Item("Edit") = 1
-        End If
-        pdgUser.RowFilter = ""
+        subStepSet(vIdx, "Pic", lvPic.SelectedItems(0).Index)
         Me.Close()
     End Sub
 

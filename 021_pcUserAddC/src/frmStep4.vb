@@ -6,21 +6,12 @@ Public Class frmStep4
     Dim vIdx As Integer
 
     Private Sub frmStep4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        If pStepB = False Then
-            vIdx = CInt(Val(frmMain.lblMainidx.Text))
-        Else
-            vIdx = CInt(Val(frmStep7.lblMainidx.Text))
-        End If
+        vIdx = funStepIdx()
     End Sub
 
     '--> 닫힐 때 계정 변경(frmStep7)으로 돌아감
     Private Sub frmStep4_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        If pStepB = False Then
-            frmMain.Show()
-        Else
-            frmStep7.subUserSet(vIdx)
-            frmStep7.Show()
-        End If
+        subStepBack(vIdx)
     End Sub
 
     '--> 이름 변경 (빈 이름은 거부)
@@ -29,12 +20,7 @@ Public Class frmStep4
             MsgBox("계정 이름을 입력하십시오.", MsgBoxStyle.Exclamation, "계정 이름 변경")
             Exit Sub
         End If
-        pdgUser.RowFilter = "idx=" & vIdx
-        If pdgUser.Count > 0 Then
-            pdgUser(0).Item("name") = txtName.Text
-            pdgUser(0).Item("Edit") = 1
-        End If
-        pdgUser.RowFilter = ""
+        subStepSet(vIdx, "name", txtName.Text)
         Me.Close()
     End Sub
 

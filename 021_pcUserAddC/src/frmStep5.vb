@@ -6,11 +6,7 @@ Public Class frmStep5
     Dim vIdx As Integer
 
     Private Sub frmStep5_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        If pStepB = False Then
-            vIdx = CInt(Val(frmMain.lblMainidx.Text))
-        Else
-            vIdx = CInt(Val(frmStep7.lblMainidx.Text))
-        End If
+        vIdx = funStepIdx()
         pdgUser.RowFilter = "idx=" & vIdx
         If pdgUser.Count > 0 Then
             If pdgUser(0).Item("Group").ToString = "Administrator" Then
@@ -24,26 +20,16 @@ Public Class frmStep5
 
     '--> 닫힐 때 계정 변경(frmStep7)으로 돌아감
     Private Sub frmStep5_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        If pStepB = False Then
-            frmMain.Show()
-        Else
-            frmStep7.subUserSet(vIdx)
-            frmStep7.Show()
-        End If
+        subStepBack(vIdx)
     End Sub
 
     '--> 표준 사용자 또는 관리자(Administrator)
     Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
-        pdgUser.RowFilter = "idx=" & vIdx
-        If pdgUser.Count > 0 Then
-            If rdoStep5B.Checked = True Then
-                pdgUser(0).Item("Group") = "Administrator"
-            Else
-                pdgUser(0).Item("Group") = "표준 사용자"
-            End If
-            pdgUser(0).Item("Edit") = 1
+        If rdoStep5B.Checked = True Then
+            subStepSet(vIdx, "Group", "Administrator")
+        Else
+            subStepSet(vIdx, "Group", "표준 사용자")
         End If
-        pdgUser.RowFilter = ""
         Me.Close()
     End Sub
 

@@ -5,11 +5,7 @@ Public Class frmStep6
     Dim vIdx As Integer
 
     Private Sub frmStep6_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        If pStepB = False Then
-            vIdx = CInt(Val(frmMain.lblMainidx.Text))
-        Else
-            vIdx = CInt(Val(frmStep7.lblMainidx.Text))
-        End If
+        vIdx = funStepIdx()
         For i As Integer = 0 To pdgUser.Count - 1
             Dim vItem As New ListViewItem(pdgUser(i)("name").ToString, CInt(Val(pdgUser(i)("Pic").ToString)))
             vItem.Tag = pdgUser(i)("idx")
@@ -19,12 +15,7 @@ Public Class frmStep6
 
     '--> 닫힐 때 계정 변경(frmStep7)으로 돌아감
     Private Sub frmStep6_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        If pStepB = False Then
-            frmMain.Show()
-        Else
-            frmStep7.subUserSet(vIdx)
-            frmStep7.Show()
-        End If
+        subStepBack(vIdx)
     End Sub
 
     '--> 선택한 계정으로 계정 변경(frmStep7)에 돌아감

@@ -6,31 +6,17 @@ Public Class frmStep9
     Dim vIdx As Integer
 
     Private Sub frmStep9_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        If pStepB = False Then
-            vIdx = CInt(Val(frmMain.lblMainidx.Text))
-        Else
-            vIdx = CInt(Val(frmStep7.lblMainidx.Text))
-        End If
+        vIdx = funStepIdx()
     End Sub
 
     '--> 닫힐 때 계정 변경(frmStep7)으로 돌아감
     Private Sub frmStep9_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        If pStepB = False Then
-            frmMain.Show()
-        Else
-            frmStep7.subUserSet(vIdx)
-            frmStep7.Show()
-        End If
+        subStepBack(vIdx)
     End Sub
 
     '--> 암호 만들기
     Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
-        pdgUser.RowFilter = "idx=" & vIdx
-        If pdgUser.Count > 0 Then
-            pdgUser(0).Item("Pass") = txtPass.Text
-            pdgUser(0).Item("Edit") = 1
-        End If
-        pdgUser.RowFilter = ""
+        subStepSet(vIdx, "Pass", txtPass.Text)
         Me.Close()
     End Sub
 

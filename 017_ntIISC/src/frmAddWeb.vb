@@ -18,18 +18,7 @@ Public Class frmAddWeb
         Dim vSite As String = Trim(txtSite.Text)
         Dim vIP As String = comIP.Text
 
-        If vSite = "" Then
-            MsgBox("사이트 이름을 지정해야 합니다.", MsgBoxStyle.Exclamation, "웹 사이트 추가")
-            Exit Sub
-        End If
-        If Not IsNothing(frmMain.tvLeft.Nodes(0).Nodes(1).Nodes(vSite)) Then
-            MsgBox("이 이름을 가진 사이트가 이미 있습니다.", MsgBoxStyle.Exclamation, "웹 사이트 추가")
-            Exit Sub
-        End If
-        If Trim(txtSiteDir.Text) = "" Then
-            MsgBox("이 사이트의 실제 경로를 지정해야 합니다.", MsgBoxStyle.Exclamation, "웹 사이트 추가")
-            Exit Sub
-        End If
+        If Not funSiteAddCheck(vSite, txtSiteDir.Text, "웹 사이트 추가") Then Exit Sub
         If vIP = "지정하지 않은 모든 IP" Then vIP = "*"
 
         pName = vSite

@@ -526,7 +526,6 @@ Partial Public Class frmMain
 
         Dim vidx As Integer, vi As Integer, vItemcnt As Integer, vsite_idx As Integer
         Dim vnode As TreeNode = tvLeft.SelectedNode, vsite As String
-        vsite_idx = Val(vnode.Tag)
         vsite = vnode.Text
         Dim vbc As Integer
         Dim vba As String
@@ -616,7 +615,6 @@ Partial Public Class frmMain
 
         Dim vidx As Integer, vi As Integer, vItemcnt As Integer, vsite_idx As Integer
         Dim vnode As TreeNode = tvLeft.SelectedNode, vsite As String
-        vsite_idx = Val(vnode.Tag)
         vsite = vnode.Text
 
         Dim vbc As Integer
@@ -662,7 +660,6 @@ Partial Public Class frmMain
 
         Dim vidx As Integer, vi As Integer, vItemcnt As Integer, vsite_idx As Integer
         Dim vnode As TreeNode = tvLeft.SelectedNode, vsite As String
-        vsite_idx = Val(vnode.Tag)
         vsite = vnode.Text
 
         Dim vbc As Integer
@@ -706,7 +703,6 @@ Partial Public Class frmMain
 
         Dim vidx As Integer, vi As Integer, vItemcnt As Integer, vsite_idx As Integer
         Dim vnode As TreeNode = tvLeft.SelectedNode, vsite As String
-        vsite_idx = Val(vnode.Tag)
         vsite = vnode.Text
 
         Dim vbc As Integer

@@ -379,6 +379,29 @@ Public Class frmMain
         End If
     End Sub
 
+    ''' <summary>
+    ''' Adds a new zone (frmNewA, frmNewB): its row, and its node under the lookup folder vFolder
+    ''' (0 정방향, 1 역방향). Selecting the new zone and then the folder again rebuilds the
+    ''' folder's zone list.
+    ''' </summary>
+    Friend Sub subZoneAdd(ByVal vFolder As Integer, ByVal vKind As String, ByVal vName As String, ByVal vIP As String, ByVal vFile As String, ByVal vUpdate As String)
+        Dim vPart As String = IIf(vFolder = 0, "정방향", "역방향")
+        ' Columns as funOpenExamInfo makes them: idx, Part, Kind, Name, IP, File, Update, PropSOA,
+        ' PropName, PropWINS, PropArea, Host, State, IP4.
+        Dim vIdx As Integer = Val(vdgView.Table.Compute("Max(idx)", "").ToString) + 1
+        vdgView.Table.Rows.Add(vIdx, vPart, vKind, vName, vIP, vFile, vUpdate, "", _
+                               tvLeft.Nodes(0).Nodes(0).Text, "", "", "", "실행 중", "0")
+
+        Dim childnode As New TreeNode(vName, 3, 3)
+        childnode.Name = vIdx.ToString
+        childnode.Tag = vPart
+        Dim tnode As TreeNode = tvLeft.Nodes(0).Nodes(0).Nodes(vFolder)
+        tnode.Nodes.Add(childnode)
+        tnode.Expand()
+        tvLeft.SelectedNode = childnode
+        tvLeft.SelectedNode = tnode
+    End Sub
+
     Private Sub emenuUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles emenuUpdate.Click
     End Sub
 

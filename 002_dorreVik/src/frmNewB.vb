@@ -28,7 +28,6 @@ Public Class frmNewB
         Dim vName As String = txtName.Text
         Dim vKind As String = "표준 주 영역"
         Dim vUpdate As String = "1"
-        Dim vIdx As Integer
 
         If rdoKind2.Checked Then vKind = "보조 영역"
         If rdoKind3.Checked Then vKind = "스텁 영역"
@@ -36,18 +35,7 @@ Public Class frmNewB
 
         ' IP keeps the network ID with a closing dot ("10.0.0."): frmNewPTR and frmEditPTR show it
         ' in front of the host part the user types.
-        vIdx = Val(vdgView.Table.Compute("Max(idx)", "").ToString) + 1
-        vdgView.Table.Rows.Add(vIdx, "역방향", vKind, vName, Trim(txtIP.Text) & ".", Trim(txtFile.Text), vUpdate, "", _
-                               frmMain.tvLeft.Nodes(0).Nodes(0).Text, "", "", "", "실행 중", "0")
-
-        Dim childnode As New TreeNode(vName, 3, 3)
-        childnode.Name = vIdx.ToString
-        childnode.Tag = "역방향"
-        Dim tnode As TreeNode = frmMain.tvLeft.Nodes(0).Nodes(0).Nodes(1)
-        tnode.Nodes.Add(childnode)
-        tnode.Expand()
-        frmMain.tvLeft.SelectedNode = childnode
-        frmMain.tvLeft.SelectedNode = tnode
+        frmMain.subZoneAdd(1, vKind, vName, Trim(txtIP.Text) & ".", Trim(txtFile.Text), vUpdate)
         Me.Close()
     End Sub
 End Class

@@ -75,6 +75,16 @@ Public Class TortaToTests
               End Sub)
     End Sub
 
+    Private Sub Reserve(ByVal vMain As Dhcp.frmMain, ByVal vScope As String, ByVal vName As String, ByVal vIP As String)
+        Select_(vMain, "IPv4", "범위 [" & vScope & "]", "예약")
+        Modal(Sub() vMain.jmenuProm.PerformClick(),
+              Sub(f)
+                  Dim r = CType(f, Dhcp.frmReserve)
+                  r.txtName.Text = vName : r.txtIP.Text = vIP : r.txtMac.Text = "00-11-22-33-44-55"
+                  r.btnOk.PerformClick()
+              End Sub)
+    End Sub
+
     <Fact>
     Public Sub BrowsingShowsEachNodesList()
         Dim vMain = Start()
@@ -348,12 +358,7 @@ Public Class TortaToTests
             RightClickNode(vMain, vNode)
             Assert.True(vMain.jmenu.Visible)
             vMain.jmenu.Close()
-            Modal(Sub() vMain.jmenuProm.PerformClick(),
-                  Sub(f)
-                      Dim r = CType(f, Dhcp.frmReserve)
-                      r.txtName.Text = "printer" : r.txtIP.Text = "10.2.2.50" : r.txtMac.Text = "00-11-22-33-44-55"
-                      r.btnOk.PerformClick()
-                  End Sub)
+            Reserve(vMain, "10.2.2.1", "printer", "10.2.2.50")
             Assert.True(vMain.lvLevel5.Visible)
             Assert.Equal({"[10.2.2.50] printer"}, Texts(vMain.lvLevel5))
 
@@ -374,16 +379,6 @@ Public Class TortaToTests
         Finally
             Finish()
         End Try
-    End Sub
-
-    Private Sub Reserve(ByVal vMain As Dhcp.frmMain, ByVal vScope As String, ByVal vName As String, ByVal vIP As String)
-        Select_(vMain, "IPv4", "범위 [" & vScope & "]", "예약")
-        Modal(Sub() vMain.jmenuProm.PerformClick(),
-              Sub(f)
-                  Dim r = CType(f, Dhcp.frmReserve)
-                  r.txtName.Text = vName : r.txtIP.Text = vIP : r.txtMac.Text = "00-11-22-33-44-55"
-                  r.btnOk.PerformClick()
-              End Sub)
     End Sub
 
     ' Deleted rows stay counted, so each scope, reservation and filter added after deletes gets an

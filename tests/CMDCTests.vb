@@ -10,7 +10,7 @@ Public Class CMDCTests
 
     ' The key goes up in the input box, as when the user releases it.
     Private Sub Key(ByVal vMain As Cmd.frmMain, ByVal vKey As Keys)
-        GetType(Control).GetMethod("OnKeyUp", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(vMain.txtInput, {New KeyEventArgs(vKey)})
+        Raise(vMain.txtInput, "KeyUp", New KeyEventArgs(vKey))
     End Sub
 
     ' Types a line and presses Enter; returns what the console shows.

@@ -55,8 +55,7 @@ Public Class DorreVikTests
     ' Double-clicks row i of the zone's list; answer gets the editor it opens.
     Private Sub DoubleClick(ByVal vMain As Dns.frmMain, ByVal i As Integer, ByVal answer As Action(Of Form))
         SelectRow(vMain.lvlevel2, i)
-        Modal(Sub() GetType(Control).GetMethod("OnMouseDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(
-                  vMain.lvlevel2, {New MouseEventArgs(MouseButtons.Left, 2, 10, 10, 0)}), answer)
+        Modal(Sub() Raise(vMain.lvlevel2, "MouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 10, 10, 0)), answer)
     End Sub
 
     ' 다른 새 레코드: picks a kind and answers the dialog it opens, then closes the list.

@@ -23,7 +23,7 @@ Public Class NtEventCTests
 
     Private Sub DoubleClick(ByVal lv As ListView, ByVal i As Integer, ByVal answer As Action(Of Form))
         lv.Items(i).Selected = True
-        Modal(Sub() GetType(Control).GetMethod("OnDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(lv, {EventArgs.Empty}), answer)
+        Modal(Sub() Raise(lv, "DoubleClick", EventArgs.Empty), answer)
     End Sub
 
     ' The idx of the events marked as copied.

@@ -23,7 +23,7 @@ Public Class NtIISCTests
 
     ' Raises a protected event (On<name>) the way a user action would.
     Private Sub Raise(ByVal c As Object, ByVal name As String, ByVal e As EventArgs)
-        c.GetType().GetMethod("On" & name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, New Object() {e})
+        Ui.Raise(c, name, e)
         Pump(50)
     End Sub
 

@@ -15,7 +15,7 @@ Public Class NtProgramCTests
         Dim vGrid = vMain.dgStep1
         Dim vBefore = CBool(vGrid.Rows(vRow).Cells(0).Value)
         vGrid.CurrentCell = vGrid.Rows(vRow).Cells(0)
-        GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(vGrid, {New DataGridViewCellEventArgs(0, vRow)})
+        Raise(vGrid, "CellContentClick", New DataGridViewCellEventArgs(0, vRow))
         ' The click's edit is committed at once, so the row reads its new state.
         Assert.Equal(Not vBefore, CBool(vGrid.Rows(vRow).Cells(0).Value))
     End Sub

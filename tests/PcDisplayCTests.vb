@@ -24,7 +24,7 @@ Public Class PcDisplayCTests
 
     ' Raises a protected On<Event> of a control, as the user's mouse does.
     Private Sub Raise(ByVal vControl As Control, ByVal vEvent As String, ByVal vArgs As EventArgs)
-        vControl.GetType().GetMethod("On" & vEvent, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {vArgs.GetType()}, Nothing).Invoke(vControl, {vArgs})
+        Ui.Raise(vControl, vEvent, vArgs)
         Pump(50)
     End Sub
 

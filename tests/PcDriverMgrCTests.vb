@@ -21,8 +21,7 @@ Public Class PcDriverMgrCTests
 
     ' Raises a tree mouse event (NodeMouseClick or NodeMouseDoubleClick) on a node as a user's click does.
     Private Sub Click(ByVal vMain As Dm.frmMain, ByVal vEvent As String, ByVal vNode As TreeNode, ByVal vButton As MouseButtons)
-        GetType(TreeView).GetMethod("On" & vEvent, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(
-            vMain.tvList, {New TreeNodeMouseClickEventArgs(vNode, vButton, If(vEvent.Contains("Double"), 2, 1), 10, 5)})
+        Raise(vMain.tvList, vEvent, New TreeNodeMouseClickEventArgs(vNode, vButton, If(vEvent.Contains("Double"), 2, 1), 10, 5))
     End Sub
 
     ' Runs action, which opens a properties dialog, closes it with 취소 and returns it.

@@ -26,16 +26,12 @@ Public Class PcRegistryCTests
     ' Clicks a value in the list (its MouseUp shows and enables 편집's value items).
     Private Sub ClickValue(ByVal f As Reg.frmMain, ByVal name As String)
         f.lvEx.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = name).Selected = True
-        Raise(f.lvEx, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+        Raise(f.lvEx, "MouseUp", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
     End Sub
 
     Private Function Data(ByVal f As Reg.frmMain, ByVal name As String) As String
         Return f.lvEx.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = name).SubItems(2).Text
     End Function
-
-    Private Sub Raise(ByVal c As Control, ByVal method As String, ByVal args As EventArgs)
-        c.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {args})
-    End Sub
 
     Private Function Ctl(ByVal d As Form, ByVal name As String) As Control
         Return d.Controls.Find(name, True)(0)
@@ -70,7 +66,7 @@ Public Class PcRegistryCTests
         Pump(20)
         If label Is Nothing Then
             ' Esc: Windows raises AfterLabelEdit with no label (Mono raises none).
-            Raise(f.tvLeft, "OnAfterLabelEdit", New NodeLabelEditEventArgs(node))
+            Raise(f.tvLeft, "AfterLabelEdit", New NodeLabelEditEventArgs(node))
         Else
             f.tvLeft.Controls.OfType(Of TextBox)().First().Text = label
         End If
@@ -83,7 +79,7 @@ Public Class PcRegistryCTests
     Private Function RenameValue(ByVal f As Reg.frmMain, ByVal name As String, ByVal label As String) As Boolean
         Dim vItem = f.lvEx.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = name)
         Dim e As New LabelEditEventArgs(vItem.Index, label)
-        Raise(f.lvEx, "OnAfterLabelEdit", e)
+        Raise(f.lvEx, "AfterLabelEdit", e)
         If Not e.CancelEdit AndAlso label IsNot Nothing Then vItem.Text = label
         Return e.CancelEdit
     End Function
@@ -121,7 +117,7 @@ Public Class PcRegistryCTests
                 ClickValue(f, "새 값 #" & (i + 1))
                 Dim vDialog As Form
                 If i = 1 Then   ' a double-click opens the editor too
-                    vDialog = Edit(Sub() Raise(f.lvEx, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0)), vIn(i))
+                    vDialog = Edit(Sub() Raise(f.lvEx, "MouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0)), vIn(i))
                 Else
                     vDialog = Edit(Sub() f.mnuEditEdit.PerformClick(), vIn(i))
                 End If

@@ -19,14 +19,14 @@ Public Class PcUserAddCTests
     End Sub
 
     Private Sub Raise(ByVal c As Control, ByVal method As String)
-        c.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {GetType(EventArgs)}, Nothing).Invoke(c, {EventArgs.Empty})
+        Ui.Raise(c, method, EventArgs.Empty)
         Pump()
     End Sub
 
     ' Clicks an account in a list (one click opens it).
     Private Sub Pick(ByVal lv As ListView, ByVal name As String)
         lv.Items.Cast(Of ListViewItem)().First(Function(it) it.Text = name).Selected = True
-        Raise(lv, "OnItemActivate")
+        Raise(lv, "ItemActivate")
     End Sub
 
     ' Opens an account's 계정 변경 page from frmMain.
@@ -81,7 +81,7 @@ Public Class PcUserAddCTests
         Dim vMain = Start()
         Try
             Dim f7 = Account(vMain, "User1")
-            Raise(f7.lblStep701, "OnClick")
+            Raise(f7.lblStep701, "Click")
             Dim f4 = Ua.My.MyProject.Forms.frmStep4
             Assert.True(f4.Visible AndAlso Not f7.Visible)
             f4.txtName.Text = "Kim" : f4.btnOk.PerformClick() : Pump()
@@ -100,7 +100,7 @@ Public Class PcUserAddCTests
         Dim vMain = Start()
         Try
             Dim f7 = Account(vMain, "User1")
-            Raise(f7.lblStep701, "OnClick")
+            Raise(f7.lblStep701, "Click")
             Dim f4 = Ua.My.MyProject.Forms.frmStep4
             f4.txtName.Text = "  "
             Assert.Equal("계정 이름을 입력하십시오.", MsgAnswer(Sub() f4.btnOk.PerformClick()))
@@ -119,17 +119,17 @@ Public Class PcUserAddCTests
         Dim vMain = Start()
         Try
             Dim f7 = Account(vMain, "MyPC")
-            Raise(f7.lblStep702, "OnClick")
+            Raise(f7.lblStep702, "Click")
             Ua.My.MyProject.Forms.frmStep9.txtPass.Text = "abc"
             Ua.My.MyProject.Forms.frmStep9.btnOk.PerformClick() : Pump()
             Assert.Equal("암호 사용", f7.lblStep7Pass.Text)
             Assert.True(f7.lblStep703.Visible AndAlso f7.lblStep704.Visible AndAlso Not f7.lblStep702.Visible)
             Assert.Equal("abc", Row(1)("Pass"))
-            Raise(f7.lblStep703, "OnClick")
+            Raise(f7.lblStep703, "Click")
             Ua.My.MyProject.Forms.frmStep1.txtPass.Text = "xyz"
             Ua.My.MyProject.Forms.frmStep1.btnOk.PerformClick() : Pump()
             Assert.Equal("xyz", Row(1)("Pass"))
-            Raise(f7.lblStep704, "OnClick")
+            Raise(f7.lblStep704, "Click")
             Ua.My.MyProject.Forms.frmStep2.btnOk.PerformClick() : Pump()
             Assert.Equal("", f7.lblStep7Pass.Text)
             Assert.True(f7.lblStep702.Visible AndAlso Not f7.lblStep703.Visible)
@@ -144,7 +144,7 @@ Public Class PcUserAddCTests
         Dim vMain = Start()
         Try
             Dim f7 = Account(vMain, "User1")
-            Raise(f7.lblStep705, "OnClick")
+            Raise(f7.lblStep705, "Click")
             Dim f3 = Ua.My.MyProject.Forms.frmStep3
             Assert.Equal(8, f3.lvPic.Items.Count)
             f3.lvPic.Items(5).Selected = True
@@ -161,7 +161,7 @@ Public Class PcUserAddCTests
         Dim vMain = Start()
         Try
             Dim f7 = Account(vMain, "User1")
-            Raise(f7.lblStep706, "OnClick")
+            Raise(f7.lblStep706, "Click")
             Dim f5 = Ua.My.MyProject.Forms.frmStep5
             Assert.True(f5.rdoStep5A.Checked)
             f5.rdoStep5B.Checked = True
@@ -177,7 +177,7 @@ Public Class PcUserAddCTests
         Dim vMain = Start()
         Try
             Dim f7 = Account(vMain, "User1")
-            Raise(f7.lblStep707, "OnClick")
+            Raise(f7.lblStep707, "Click")
             Dim f10 = Ua.My.MyProject.Forms.frmStep10
             Assert.Equal("User1 계정을 삭제 하시겠습니까?", f10.lblStep10Title.Text)
             f10.btnOk.PerformClick() : Pump()
@@ -194,7 +194,7 @@ Public Class PcUserAddCTests
         Dim vMain = Start()
         Try
             Dim f7 = Account(vMain, "MyPC")
-            Raise(f7.lblStep708, "OnClick")
+            Raise(f7.lblStep708, "Click")
             Dim f6 = Ua.My.MyProject.Forms.frmStep6
             Assert.Equal("MyPC,Guest,User1", Names(f6.lvUser))
             Pick(f6.lvUser, "User1")
@@ -210,22 +210,22 @@ Public Class PcUserAddCTests
     Public Sub UacLevelIsSavedOnOkAndShownAgain()
         Dim vMain = Start()
         Try
-            Modal(Sub() Raise(vMain.lblMain01, "OnClick"),
+            Modal(Sub() Raise(vMain.lblMain01, "Click"),
                   Sub(f)
                       Dim u = DirectCast(f, Ua.frmUserSet)
                       Assert.Equal(3, u.tbar.Value)
                       Assert.True(u.panC.Visible AndAlso u.panC.Size = New Size(378, 233))
-                      u.tbar.Value = 1 : Raise(u.tbar, "OnScroll")
+                      u.tbar.Value = 1 : Raise(u.tbar, "Scroll")
                       Assert.True(u.panA.Visible AndAlso Not u.panC.Visible AndAlso u.panA.Location = u.panC.Location)
                       u.btnOk.PerformClick()
                   End Sub)
             Assert.True(Ua.pdgUser.Table.Rows.Cast(Of DataRow)().All(Function(r) r("setup").ToString = "1"))
             Assert.Equal("1", Row(1)("Edit").ToString)
-            Modal(Sub() Raise(vMain.lblMain01, "OnClick"),
+            Modal(Sub() Raise(vMain.lblMain01, "Click"),
                   Sub(f)
                       Dim u = DirectCast(f, Ua.frmUserSet)
                       Assert.True(u.tbar.Value = 1 AndAlso u.panA.Visible)
-                      u.tbar.Value = 4 : Raise(u.tbar, "OnScroll")
+                      u.tbar.Value = 4 : Raise(u.tbar, "Scroll")
                       u.btnCancel.PerformClick()
                   End Sub)
             Assert.Equal("1", Row(2)("setup").ToString)

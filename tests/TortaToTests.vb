@@ -31,14 +31,12 @@ Public Class TortaToTests
     End Function
 
     Private Sub RightClickNode(ByVal vMain As Dhcp.frmMain, ByVal vNode As TreeNode)
-        GetType(TreeView).GetMethod("OnNodeMouseClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(
-            vMain.tvLeft, {New TreeNodeMouseClickEventArgs(vNode, MouseButtons.Right, 1, 5, 5)})
+        Raise(vMain.tvLeft, "NodeMouseClick", New TreeNodeMouseClickEventArgs(vNode, MouseButtons.Right, 1, 5, 5))
     End Sub
 
     Private Sub RightClickItem(ByVal vList As ListView, ByVal vIndex As Integer)
         vList.Items(vIndex).Selected = True
-        GetType(Control).GetMethod("OnMouseUp", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(
-            vList, {New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0)})
+        Raise(vList, "MouseUp", New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0))
     End Sub
 
     ' 새 범위 마법사 (IPv4) from IPv4's 동작 menu, through every page with routers only.

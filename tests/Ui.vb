@@ -13,6 +13,11 @@ Public Module Ui
         Loop While Now < vEnd
     End Sub
 
+    ''' <summary>Raises a control's protected event On&lt;name&gt; with e, as a user's action does.</summary>
+    Public Sub Raise(ByVal c As Object, ByVal name As String, ByVal e As EventArgs)
+        c.GetType().GetMethod("On" & name, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
+    End Sub
+
     ''' <summary>
     ''' Runs action, which opens a modal dialog (a form or a message box), and calls answer with that
     ''' dialog; answer must close it. Returns the dialog. Fails when no dialog opened, and closes one

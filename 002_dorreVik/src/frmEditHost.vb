@@ -51,15 +51,15 @@ Public Class frmEditHost
 
         vtxtIP = Trim(txtIP.Text)
 
-        ipc = False
-        ' Blank text counts as valid here, so OK stays enabled.
+        ' Blank text counts as invalid, as in frmNewHost, so OK is disabled.
+        ipc = (vtxtIP = "")
         If vtxtIP <> "" Then
             vRecordx = Split(vtxtIP, ".")
             LenR = vRecordx.Length
 
             If LenR = 4 Then
                 For i = 0 To LenR - 1
-                    If Val(vRecordx(i)) < 0 Or Val(vRecordx(i)) > 255 Then
+                    If Not IsNumeric(vRecordx(i)) OrElse Val(vRecordx(i)) < 0 Or Val(vRecordx(i)) > 255 Then
                         ipc = True
                         Exit For
                     End If

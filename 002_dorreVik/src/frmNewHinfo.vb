@@ -6,6 +6,7 @@ Public Class frmNewHinfo
 
     Private Sub frmNewHinfo_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         txtName.Text = modName.pName & "."
+        btnOk.Enabled = True
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
@@ -14,11 +15,6 @@ Public Class frmNewHinfo
 
     Private Sub txtHost_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtHost.TextChanged
         txtName.Text = Trim(txtHost.Text) & "." & modName.pName
-        If Trim(txtHost.Text) = "" Then
-            btnOk.Enabled = False
-        Else
-            btnOk.Enabled = True
-        End If
     End Sub
 
     Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click

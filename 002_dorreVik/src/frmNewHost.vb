@@ -34,14 +34,14 @@ Public Class frmNewHost
 
 
         tIP = Trim(txtIP.Text)
-        chk = False
+        chk = (tIP = "")
 
         If tIP <> "" Then
             tmp = Split(tIP, ".")
             y = tmp.Length
             If y = 4 Then
                 For x = 0 To y - 1
-                    If Val(tmp(x)) < 0 Or Val(tmp(x)) > 255 Then
+                    If Not IsNumeric(tmp(x)) OrElse Val(tmp(x)) < 0 Or Val(tmp(x)) > 255 Then
                         chk = True : Exit For
                     End If
 
@@ -152,8 +152,8 @@ Public Class frmNewHost
         txtHost.Text = ""
         txtName.Text = pName & "."
         txtIP.Text = ""
-        ' Clearing txtIP fires TextChanged, and subIPCheck re-enables OK on empty text, so this
-        ' line must come after it.
+        ' Clearing txtIP fires TextChanged, which runs subIPCheck; OK is also disabled here
+        ' explicitly after it.
         btnOk.Enabled = False
     End Sub
 

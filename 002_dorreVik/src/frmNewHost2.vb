@@ -29,10 +29,10 @@ Public Class frmNewHost2
             Dim arrIPA() As String = Split(pips, ".")
             iplen = arrIPA.Length
 
-            ' Four dot-separated parts are needed, each with a Val between 0 and 255.
+            ' Four dot-separated parts are needed, each numeric with a Val between 0 and 255.
             If iplen = 4 Then '아이피 형식 체크
                 For i = 0 To iplen - 1
-                    If Val(arrIPA(i)) < 0 Or Val(arrIPA(i)) > 255 Then
+                    If Not IsNumeric(arrIPA(i)) OrElse Val(arrIPA(i)) < 0 Or Val(arrIPA(i)) > 255 Then
                         ErrChk = True
                         Exit For
                     End If
@@ -40,6 +40,8 @@ Public Class frmNewHost2
             Else
                 ErrChk = True
             End If
+        Else
+            ErrChk = True
         End If
         If ErrChk = False Then
             btnOk.Enabled = True

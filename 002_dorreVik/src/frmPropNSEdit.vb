@@ -67,6 +67,7 @@ Public Class frmPropNSEdit
     End Sub
 
     Private Sub lstIP_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstIP.SelectedIndexChanged
+        btnDel.Enabled = (lstIP.SelectedIndex >= 0)
         If lstIP.Items.Count > 1 Then
             If lstIP.SelectedIndex > 0 Then
                 btnUp.Enabled = True

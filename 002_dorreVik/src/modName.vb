@@ -36,13 +36,13 @@ Module modName
         If strT = "" Then
             DeTagCheck = ""
         Else
-            strT = Replace(strT, "&amp;", "&")
             strT = Replace(strT, "&#39;", "'")
             strT = Replace(strT, "&#44;", ",")
             strT = Replace(strT, "&#46;", ".")
             strT = Replace(strT, "&#34;", """")
             strT = Replace(strT, "&lt;", "<")
             strT = Replace(strT, "&gt;", ">")
+            strT = Replace(strT, "&amp;", "&")
             DeTagCheck = strT
         End If
     End Function

@@ -137,6 +137,7 @@ Public Class frmGetData
         Dim fp As IO.TextWriter
 
         btnStart.Enabled = False
+        btnGet.Enabled = False
 
         vCount = 0
         tStr = ""
@@ -158,9 +159,9 @@ Public Class frmGetData
         If tStr = "" Then
         Else
             vMsg = lblDir.Text
-            ' Every ".txt" is replaced, in any letter case. For example, "C:\a.TXT" becomes
+            ' Only the file name's extension is replaced. For example, "C:\a.TXT" becomes
             ' "C:\a_reg.txt".
-            vMsg = Replace(vMsg, ".txt", "_reg.txt", 1, -1, CompareMethod.Text)
+            vMsg = IO.Path.Combine(IO.Path.GetDirectoryName(vMsg), IO.Path.GetFileNameWithoutExtension(vMsg) & "_reg.txt")
             ' False overwrites an earlier output file of the same name.
             fp = New IO.StreamWriter(vMsg, False)
             ' WriteLine adds one more line break after the last name's CrLf.
@@ -173,5 +174,6 @@ Public Class frmGetData
 
 
         btnStart.Enabled = True
+        btnGet.Enabled = True
     End Sub
 End Class

@@ -191,6 +191,11 @@ Public Class frmMain
             Exit Sub
         End If
         vlbl = e.Label
+        If String.IsNullOrEmpty(vlbl) Then
+            e.CancelEdit = True
+            tvLeft.LabelEdit = False
+            Exit Sub
+        End If
         Dim vOText As String = e.Node.Text
         vTNode = e.Node.Parent
         vCnt = vTNode.Nodes.Count
@@ -216,7 +221,7 @@ Public Class frmMain
         vDirs = Split(vDirOld, "\")
         vDirs(vDirs.Length - 1) = vlbl
 
-        vdgView.RowFilter = "Hdir='" & vDirOld & "'"
+        vdgView.RowFilter = "Hdir='" & Replace(vDirOld, "'", "''") & "' and HNew>=0"
         vCnt = vdgView.Count
         If vCnt > 0 Then
             For i = 0 To vCnt - 1
@@ -254,7 +259,7 @@ Public Class frmMain
             vkey = Val(vNode.Nodes(i).Tag)
             vOKey = Replace(vNode.Nodes(i).FullPath, "컴퓨터\", "")
             vNKey = Replace(vOKey, vDirOld & "\", vDirNew & "\")
-            vdgView.RowFilter = "Hdir='" & vOKey & "' "
+            vdgView.RowFilter = "Hdir='" & Replace(vOKey, "'", "''") & "' and HNew>=0"
             vCnt = vdgView.Count
             If vCnt > 0 Then
                 ' Same as the key rename: each row drops out of the Hdir filter once its HDir
@@ -295,7 +300,7 @@ Public Class frmMain
 
             ' Only value rows of this key that are not deleted are listed. The list Tag holds idx,
             ' and ToolTipText holds the path without the root prefix.
-            vdgView.RowFilter = "HKey=0 and Hdir='" & dir & "' and Hnew >= 0"
+            vdgView.RowFilter = "HKey=0 and Hdir='" & Replace(dir, "'", "''") & "' and Hnew >= 0"
             vcnt = vdgView.Count
             lvEx.Items.Clear()
             If vcnt > 0 Then
@@ -376,6 +381,11 @@ Public Class frmMain
             Exit Sub
         End If
         vlbl = e.Label
+        If String.IsNullOrEmpty(vlbl) Then
+            e.CancelEdit = True
+            lvEx.LabelEdit = False
+            Exit Sub
+        End If
         vCnt = lvEx.Items.Count
         ' 같은 이름이 있으면 return
         For i = 0 To vCnt - 1
@@ -392,7 +402,7 @@ Public Class frmMain
         ' The item's tooltip holds its key path; the filter needs it without the root prefix.
         vOText = Replace(lvEx.Items(e.Item).ToolTipText, "컴퓨터\", "")
 
-        vdgView.RowFilter = "idx=" & vkey & " and Hdir='" & vOText & "' and HKey=0"
+        vdgView.RowFilter = "idx=" & vkey & " and Hdir='" & Replace(vOText, "'", "''") & "' and HKey=0"
         If vdgView.Count > 0 Then
             vdgView.Item(0).Item("HName") = vlbl
             vdgView.Item(0).Item("HNew") = 2
@@ -508,7 +518,7 @@ Public Class frmMain
         Dim vNode As TreeNode
         vkey = 1
 
-        If tvLeft.SelectedNode.Index < 0 Then
+        If IsNothing(tvLeft.SelectedNode) OrElse tvLeft.SelectedNode.Index < 0 Then
             ' 선택 값이 없을 경우
             Exit Sub
         End If
@@ -625,13 +635,13 @@ Public Class frmMain
         Dim vkey As Integer
         Dim vRtnStr As Integer
         If lvEx.Items.Count > 0 And lvEx.SelectedItems.Count > 0 Then
-            vRtnStr = MsgBox("특정 레지스트리 값을 삭제하면 시스템이 불안정해질 수 있습니다. 이 값을 영구적으로 삭제 하시겠습니까?", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly + MsgBoxStyle.Question + MsgBoxStyle.YesNo, "값 삭제 확인")
+            vRtnStr = MsgBox("특정 레지스트리 값을 삭제하면 시스템이 불안정해질 수 있습니다. 이 값을 영구적으로 삭제 하시겠습니까?", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly + MsgBoxStyle.YesNo, "값 삭제 확인")
             If vRtnStr = MsgBoxResult.Yes Then
                 Dim vOText As String
                 vSel = lvEx.SelectedItems(0).Index
                 vkey = lvEx.SelectedItems(0).Tag
                 vOText = Replace(lvEx.SelectedItems(0).ToolTipText, "컴퓨터\", "")
-                vdgView.RowFilter = "idx=" & vkey & " and Hdir='" & vOText & "' and HKey=0"
+                vdgView.RowFilter = "idx=" & vkey & " and Hdir='" & Replace(vOText, "'", "''") & "' and HKey=0"
                 If vdgView.Count > 0 Then
                     ' Soft delete: the row stays in the table and is only hidden by the HNew>=0
                     ' filters.
@@ -646,7 +656,7 @@ Public Class frmMain
         Dim vResult As Integer
         Me.Cursor = Cursors.WaitCursor
         If Not IsNothing(tvLeft.SelectedNode) Then
-            vResult = MsgBox("현재 키 및 모든 하위 키를 영구적으로 지우시겠습니까?", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly + MsgBoxStyle.Question + MsgBoxStyle.YesNo, "키 삭제 확인")
+            vResult = MsgBox("현재 키 및 모든 하위 키를 영구적으로 지우시겠습니까?", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly + MsgBoxStyle.YesNo, "키 삭제 확인")
             If vResult = MsgBoxResult.Yes Then
                 ' Descendant rows must be marked before Remove, because subNodeDel walks the tree
                 ' nodes and their FullPath. The selected key's own rows are marked afterwards.
@@ -657,7 +667,7 @@ Public Class frmMain
                 vkey = Val(tvLeft.SelectedNode.Tag)
                 dir = Replace(tvLeft.SelectedNode.FullPath, "컴퓨터\", "")
 
-                vdgView.RowFilter = "Hdir='" & dir & "'"
+                vdgView.RowFilter = "Hdir='" & Replace(dir, "'", "''") & "'"
                 idir = vdgView.Count
                 If idir > 0 Then
                     For i = 0 To idir - 1
@@ -685,7 +695,7 @@ Public Class frmMain
             vkey = Val(vNode.Nodes(i).Tag)
             vdir = Replace(vNode.Nodes(i).FullPath, "컴퓨터\", "")
 
-            vdgView.RowFilter = "Hdir='" & vdir & "' "
+            vdgView.RowFilter = "Hdir='" & Replace(vdir, "'", "''") & "' "
             vCnt = vdgView.Count
             If vCnt > 0 Then
                 For j = 0 To vCnt - 1
@@ -839,14 +849,15 @@ Public Class frmMain
                 Exit Sub
             End If
             Dim vdata(4) As String
+            Dim vFText As String = Replace(pFindText, "'", "''")
 
             ' pFOption(0..2) select key names, value names and data; pFOption(3)=1 asks for an
             ' exact match instead of LIKE.
             If pFOption(0) = 1 Then
                 If pFOption(3) = 1 Then
-                    vdata(0) = "(Hkey=1 and Hname='" & pFindText & "')"
+                    vdata(0) = "(Hkey=1 and Hname='" & vFText & "')"
                 Else
-                    vdata(0) = "(Hkey=1 and Hname like '%" & pFindText & "%')"
+                    vdata(0) = "(Hkey=1 and Hname like '%" & vFText & "%')"
                 End If
             Else
                 vdata(0) = ""
@@ -854,9 +865,9 @@ Public Class frmMain
 
             If pFOption(1) = 1 Then
                 If pFOption(3) = 1 Then
-                    vdata(1) = "(Hkey=0 and Hname='" & pFindText & "')"
+                    vdata(1) = "(Hkey=0 and Hname='" & vFText & "')"
                 Else
-                    vdata(1) = "(Hkey=0 and Hname like '%" & pFindText & "%')"
+                    vdata(1) = "(Hkey=0 and Hname like '%" & vFText & "%')"
                 End If
             Else
                 vdata(1) = ""
@@ -864,9 +875,9 @@ Public Class frmMain
 
             If pFOption(2) = 1 Then
                 If pFOption(3) = 1 Then
-                    vdata(2) = "HData='" & pFindText & "' "
+                    vdata(2) = "HData='" & vFText & "' "
                 Else
-                    vdata(2) = "HData like '%" & pFindText & "%' "
+                    vdata(2) = "HData like '%" & vFText & "%' "
                 End If
             Else
                 vdata(2) = ""
@@ -923,7 +934,7 @@ Public Class frmMain
 
             If vdata(3) <> "" Then
                 If vFind <> "" Then
-                    vdata(3) = vdata(3) & " and Hdir like '" & vFind & "%'"
+                    vdata(3) = vdata(3) & " and Hdir like '" & Replace(vFind, "'", "''") & "%'"
                 End If
                 vFind = vdata(3) & " and HNew>=0"
             End If

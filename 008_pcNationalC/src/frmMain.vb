@@ -53,9 +53,9 @@ Public Class frmMain
         ReDim RegionArray(vCount - 1)
         For a = 0 To vCount - 1
             Regions(a) = cultures(a).DisplayName
-            ' RegionInfo is built from a specific culture's LCID, which is why only
+            ' RegionInfo is built from a specific culture's name, which is why only
             ' SpecificCultures are listed.
-            RInfo = New RegionInfo(cultures(a).LCID)
+            RInfo = New RegionInfo(cultures(a).Name)
             RegionArray(a) = RInfo.DisplayName
         Next
         ''언어배열 정렬
@@ -118,7 +118,7 @@ Public Class frmMain
                         comP1Country.SelectedItem = sFixed(1)
                         Dim com1 As ComboBox() = New ComboBox() {comP1Date1, comP1Date2, comP1Time1, comP1Time2, comP1Week}
                         c = com1.Length
-                        For b = 1 To sFixed1.Length - 1
+                        For b = 0 To sFixed1.Length - 1
                             ' Stops at the number of combos, so extra values in the record are
                             ' ignored.
                             If (b >= c) Then Exit For

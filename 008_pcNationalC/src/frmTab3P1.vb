@@ -133,7 +133,7 @@ Public Class frmTab3P1
 
         tvP1.ExpandAll()
 
-        comP1.SelectedIndex = t
+        If comP1.Items.Count > 0 Then comP1.SelectedIndex = t
     End Sub
 
     Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles btnCancel.Click
@@ -242,7 +242,7 @@ Public Class frmTab3P1
         m = lData.Length
         For n = 0 To m - 1
             xData = Split(lData(n), ChrW(16))
-            If xData.Length > 0 Then
+            If xData.Length > 1 Then
                 kList = kList & xData(0) & ChrW(16)
                 vList = vList & xData(1) & ChrW(16)
             End If

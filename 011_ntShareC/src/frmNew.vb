@@ -87,9 +87,8 @@ Public Class frmNew
                 txtStep3Name.Text = v1
                 txtStep3netDir.Text = "\\" + Trim(txtStep1Server.Text) + "\" + v1
 
-                ' The offline setting is reset to "0|1|0" every time the user moves forward from
-                ' the folder step.
-                btnStep3Value.Tag = "0|1|0"
+                ' The offline setting defaults to "0|1|0" when the user has not chosen one yet.
+                If CStr(btnStep3Value.Tag) = "" Then btnStep3Value.Tag = "0|1|0"
 
             ElseIf vStepN = 2 Then                      'step3 인가
 

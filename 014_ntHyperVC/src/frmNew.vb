@@ -94,7 +94,12 @@ Public Class frmNew
         vAryPanel(vStepN).Visible = False
         ' The row index becomes the step index, so the rows in subLeftSet must stay in the same
         ' order as the panel array.
-        vStepN = e.RowIndex
+        Dim vTo As Integer = e.RowIndex
+        Do While vStepN + 1 < vTo
+            vStepN += 1
+            If funDataCheck() = False Then vTo = vStepN
+        Loop
+        vStepN = vTo
         vAryPanel(vStepN).Visible = True
         subButtonCheck(vAryPanel.Length)
         ' A jump straight to the summary skips the refresh in funDataCheck, so the summary is
@@ -147,7 +152,7 @@ Public Class frmNew
         ElseIf vStepN = 2 Then
             ' Val reads leading digits, so "512MB" gives 512 and text without digits gives 0,
             ' which fails the 8 to 65535 range.
-            Dim vInt As Integer = Val(txtStep3.Text)
+            Dim vInt As Double = Val(txtStep3.Text)
             If vInt < 8 Or vInt > 65535 Then vCheck = False
         ElseIf vStepN = 3 Then
             Dim vName As String = Trim(txtStep2Name.Text)        '파일명
@@ -157,14 +162,15 @@ Public Class frmNew
             ' Web.vhd in C:\ProgramData\Microsoft\Windows\Hyper-V\Web\.
             If chkStep2Dir.Checked = False Then vDir = "C:\ProgramData\Microsoft\Windows\Hyper-V\"
             txtStep5AName.Text = vName & ".vhd"
-            ' vDir must end in a backslash for this join.
+            ' vDir is given a trailing backslash for this join.
+            If Not vDir.EndsWith("\") Then vDir &= "\"
             txtStep5ADir.Text = vDir & vName & "\"
             txtStep5BDir.Text = "C:\Users\Public\Documents\Hyper-V\Virtual Hard Disks\"
         ElseIf vStepN = 4 Then              '하드디스크 
             If rdoStep5A.Checked = True Then
                 If Trim(txtStep5AName.Text) = "" Then vCheck = False
                 If Trim(txtStep5ADir.Text) = "" Then vCheck = False
-                Dim vInt As Integer = Val(txtStep5ASize.Text)
+                Dim vInt As Double = Val(txtStep5ASize.Text)
                 If vInt < 1 Or vInt > 2040 Then vCheck = False
 
             ElseIf rdoStep5B.Checked = True Then

@@ -31,6 +31,13 @@ Public Class frmProp
         vdgView.RowFilter = ""
 
 
+        If vDefault Is Nothing Then
+            ReDim vDefault(5)
+            For vCnt = 0 To vDefault.Length - 1
+                vDefault(vCnt) = lvLeft.Items(vCnt * 2 + 1).SubItems(0).Text
+            Next
+        End If
+
         '라벨 변환
         txtP1.Text = vDefault(0)
         txtP2.Text = vDefault(1)

@@ -119,14 +119,9 @@ Partial Public Class frmAreaNewV4
                 Exit Sub
             End If
 
-            ' The start may not exceed the end in the fourth octet or, below, in the third. Val
+            ' The start address may not exceed the end address, compared as a whole. Val
             ' treats non-numeric text as 0.
-            If Val(vTmpArrStart(3)) > Val(vTmpArrEnd(3)) Then
-                MsgBox("올바른 주소 범위와 마스크를 입력하십시오.", MsgBoxStyle.Exclamation, "DHCP")
-                Exit Sub
-            End If
-
-            If Val(vTmpArrStart(2)) > Val(vTmpArrEnd(2)) Then
+            If funIPToLong(vDhcpStart) > funIPToLong(vDHCPEnd) Then
                 MsgBox("올바른 주소 범위와 마스크를 입력하십시오.", MsgBoxStyle.Exclamation, "DHCP")
                 Exit Sub
             End If
@@ -196,18 +191,10 @@ Partial Public Class frmAreaNewV4
     End Sub
 
     Private Sub btnStep4Add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStep4Add.Click
-        Dim vArrStart() As String
-        Dim vArrEnd() As String
-
-        Dim vArrExStart() As String
-        Dim vArrExEnd() As String
-
         ' Add does nothing unless both exclusion ends are filled.
         If Trim(Replace(ipStep4Start.Text, ".", "")) <> "" And Trim(Replace(ipStep4End.Text, ".", "")) <> "" Then
             Dim vStartIP As String = ipStep4Start.Text
             Dim vEndIP As String = ipStep4End.Text
-            vArrStart = Split(vStartIP, ".")
-            vArrEnd = Split(vEndIP, ".")
 
             Dim vStartMacIP As Long
             Dim vEndMacIP As Long
@@ -216,30 +203,12 @@ Partial Public Class frmAreaNewV4
 
             Dim vExStartIP As String = ipStart.Text
             Dim vExEndIP As String = ipEnd.Text
-            vArrExStart = Split(vExStartIP, ".")
-            vArrExEnd = Split(vExEndIP, ".")
 
-            Dim vTmpI As Integer
-            For vTmpI = 0 To 3
-                If vArrExStart(vTmpI) = "0" Then
-                    vArrExStart(vTmpI) = "1"
-                End If
-                If vArrExEnd(vTmpI) = "0" Then
-                    vArrExEnd(vTmpI) = "1"
-                End If
-                If vArrStart(vTmpI) = "0" Then
-                    vArrStart(vTmpI) = "1"
-                End If
-                If vArrEnd(vTmpI) = "0" Then
-                    vArrEnd(vTmpI) = "1"
-                End If
+            vExStartMacIP = funIPToLong(vExStartIP)
+            vExEndMacIP = funIPToLong(vExEndIP)
 
-            Next
-            vExStartMacIP = Val(vArrExStart(0)) * Val(vArrExStart(1)) * Val(vArrExStart(2)) * Val(vArrExStart(3))
-            vExEndMacIP = Val(vArrExEnd(0)) * Val(vArrExEnd(1)) * Val(vArrExEnd(2)) * Val(vArrExEnd(3))
-
-            vStartMacIP = Val(vArrStart(0)) * Val(vArrStart(1)) * Val(vArrStart(2)) * Val(vArrStart(3))
-            vEndMacIP = Val(vArrEnd(0)) * Val(vArrEnd(1)) * Val(vArrEnd(2)) * Val(vArrEnd(3))
+            vStartMacIP = funIPToLong(vStartIP)
+            vEndMacIP = funIPToLong(vEndIP)
 
             ' The exclusion's start and end must both fall inside the scope range entered on step
             ' 3, and the start may not come after the end.
@@ -419,6 +388,13 @@ Partial Public Class frmAreaNewV4
         End If
         ' The filter is cleared so that later users of vdgView see every row again.
         vdgView.RowFilter = ""
+    End Function
+
+    Private Function funIPToLong(ByVal vIP As String) As Long
+        funIPToLong = 0
+        For Each vPart As String In Split(vIP, ".")
+            funIPToLong = funIPToLong * 256 + CLng(Val(vPart))
+        Next
     End Function
 
 End Class

@@ -57,7 +57,7 @@ Public Class frmAreaPropV4
             slCh = vdgView(0).Item("Value2").ToString
             If slCh <> "" Then
                 szCh = Split(slCh, "|")
-                If szCh.Length > 0 Then
+                If szCh.Length >= 19 Then
                     ' Field order in Value2 must match the order written in btnOk_Click exactly.
                     ' Index 0 is chkP2A and index 18 is nupdownP4C, so adding or moving a field
                     ' means changing both places.

@@ -30,7 +30,7 @@ Public Class frmAreaPropV6
             lblIPB.Text = Microsoft.VisualBasic.Left(strNet, Len(strNet) - 1) & "ffff:ffff:ffff:ffff" '배포순서 1
       
             '배포순서 3
-            strTemp = vdgView(0).Item("Datelent")
+            strTemp = vdgView(0).Item("Datelent").ToString
             ' Six fields, in this order: preferred days|hours|minutes, then valid
             ' days|hours|minutes. With any other count, the designer defaults (30 days) stay.
             If strTemp <> "" Then
@@ -49,7 +49,7 @@ Public Class frmAreaPropV6
             strTemp = vdgView(0).Item("Value2").ToString
             If strTemp <> "" Then
                 sarrValue = Split(strTemp, "|")
-                If sarrValue.Length > 0 Then
+                If sarrValue.Length >= 4 Then
                     ' The field order here must match the order btnOk_Click writes into Value2.
                     Call subDataSet(chkP2A, "check", sarrValue(0))
                     Call subDataSet(chkP2B, "check", sarrValue(1))

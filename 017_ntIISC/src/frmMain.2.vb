@@ -495,7 +495,7 @@ Partial Public Class frmMain
             End Select
 
             If vStrItem <> "" And Not (vActiveValue = vStrItem) Then
-                Dim vResult As Integer = MsgBox("변경 내용이 손실됩니다. 변경 내용을 저장하시겠습니까?", vbCritical + vbQuestion + vbYesNo, "메시지")
+                Dim vResult As Integer = MsgBox("변경 내용이 손실됩니다. 변경 내용을 저장하시겠습니까?", vbQuestion + vbYesNo, "메시지")
                 If vResult = vbYes Then
                     ' Item(0) is the single row matched by idx. Answering No leaves value1
                     ' unchanged.

@@ -558,9 +558,10 @@ Partial Public Class frmMain
 
         vdgView.RowFilter = ""
 
-        ' vsplit(1) to vsplit(4) are overwritten below, so val1 needs at least five "|" fields.
-        ' There is no "||||" default here.
+        ' vsplit(1) to vsplit(4) are overwritten below, so vsplit is extended to five fields
+        ' when val1 has fewer.
         vsplit = Split(val1, "|")
+        If vsplit.Length < 5 Then ReDim Preserve vsplit(4)
 
         Dim vsp1(0) As String
         Dim vsp2(0) As String

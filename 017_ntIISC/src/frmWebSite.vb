@@ -27,8 +27,9 @@ Public Class frmwebSite
     End Sub
 
     Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
-        ' Only field 5 changes; every other field of pData is kept as it was.
-        Dim liData = Split(pData, "|")
+        ' Only field 5 changes; other fields of pData are kept, with blank fields added when too few.
+        Dim liData As String() = Split(pData, "|")
+        If liData.Length < 6 Then ReDim Preserve liData(5)
         ' A blank or all-space path leaves the dialog open.
         If Trim(Me.txtSiteDir.Text) = "" Then
             MsgBox("이 사이트의 실제 경로를 지정해야 합니다.", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "사이트 편집")

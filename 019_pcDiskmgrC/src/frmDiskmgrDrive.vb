@@ -45,7 +45,7 @@ Public Class frmDiskmgrDrive
         If lstDrive.SelectedIndex < 0 Then Exit Sub
 
         ytext = "볼륨의 드라이브 문자를 변경하면 프로그램을 더 이상 실행 하지 못할 수도 있습니다. 이 드라이브 문자를 변경하기겠습니까?"
-        iru = MsgBox(ytext, MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question, "디스크 관리")
+        iru = MsgBox(ytext, MsgBoxStyle.YesNo Or MsgBoxStyle.Critical, "디스크 관리")
         If iru = MsgBoxResult.Yes Then
             ' The removal is reported only through the cleared pDrive together with the OK result.
             pDrive = ""

@@ -72,7 +72,7 @@ Public Class frmDiskmgrDriveID
 
         ' Changing a letter can stop installed programs from running, so ask first; any answer but
         ' Yes leaves the dialog open and pDrive unchanged.
-        bb = MsgBox(msg, MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.Question, "디스크 관리")
+        bb = MsgBox(msg, MsgBoxStyle.YesNo Or MsgBoxStyle.Critical, "디스크 관리")
 
         If bb = MsgBoxResult.Yes Then
             ' pDrive is written only after Yes, in the "(X:)" form of the volume list.

@@ -16,7 +16,7 @@ Public Class frmDiskmgrFormat
         If pTmp <> "" Then pTmp = Strings.Left(Replace(pTmp, "(", ""), 2)
 
         Dim Msg As String = "이 볼륨을 포맷하면 이 볼륨에 있는 데이터가 모두 지워지니다. 포맷 하기 전에 보관할 데이터를 백업하십시오. 계속 하시겠습니까?"
-        Dim msgbox_style = MsgBoxStyle.OkCancel + MsgBoxStyle.Critical + MsgBoxStyle.Question
+        Dim msgbox_style = MsgBoxStyle.OkCancel + MsgBoxStyle.Critical
         Dim ans = MsgBox(Msg, msgbox_style, "포맷 " & pTmp)
         ' Results are stored only on OK; Cancel returns without setting DialogResult, so the
         ' dialog stays open.

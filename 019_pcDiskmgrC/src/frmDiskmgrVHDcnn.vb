@@ -27,6 +27,8 @@ Public Class frmDiskmgrVHDcnn
     ' frmDiskmgrVHDmake stores them on OK.
     If tmpDir <> "" And pDiskSize > 0 And pDiskUnit <> "" Then
       btnOk.Enabled = True
+    Else
+      btnOk.Enabled = False
     End If
   End Sub
 End Class

@@ -95,6 +95,7 @@ Public Class frmStep7
 
     Private Sub lblStep706_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblStep706.Click
         pStepB = True
+        Me.Hide()
         frmStep5.Show()
     End Sub
 

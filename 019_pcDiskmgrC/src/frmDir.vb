@@ -367,7 +367,7 @@ Public Class frmDir
             vstr2 = "선택한 " & vstr & " 폴더 또는 파일을 삭제 하시겠습니까? " & vbCrLf & _
                                     " (복구 할려면 이번 문제를 다시 시작해야합니다.)"
             Dim vint As Integer
-            vint = MsgBox(vstr2, MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question, "삭제")
+            vint = MsgBox(vstr2, MsgBoxStyle.YesNo Or MsgBoxStyle.Critical, "삭제")
             If vint = MsgBoxResult.Yes Then
                 subNodeDel()
             End If

@@ -177,6 +177,11 @@ Public Class PcRegistryCTests
             Assert.Equal({"(기본값)"}, Names(f))
             SelectKey(f, "HKEY_CURRENT_USER\Panel")
             Assert.Equal({"(기본값)", "Wallpaper", "새 값 #2"}, Names(f))
+            ' A name with an apostrophe is a plain key name.
+            Assert.Equal("Joe's", RenameKey(f, vKey, "Joe's"))
+            SelectKey(f, "HKEY_CURRENT_USER\Console")
+            SelectKey(f, "HKEY_CURRENT_USER\Joe's")
+            Assert.Equal({"(기본값)", "Wallpaper", "새 값 #2"}, Names(f))
         Finally
             Finish()
         End Try
@@ -194,6 +199,11 @@ Public Class PcRegistryCTests
             MsgAnswer(Sub() f.mnuEditDel.PerformClick(), DialogResult.Yes)
             SelectKey(f, "HKEY_CURRENT_USER\Console")
             SelectKey(f, "HKEY_CURRENT_USER\Environment")
+            Assert.Equal({"(기본값)"}, Names(f))
+            ' Renaming the key afterwards does not bring the deleted value back.
+            RenameKey(f, f.tvLeft.SelectedNode, "Env")
+            SelectKey(f, "HKEY_CURRENT_USER\Console")
+            SelectKey(f, "HKEY_CURRENT_USER\Env")
             Assert.Equal({"(기본값)"}, Names(f))
 
             Dim vSoftware = SelectKey(f, "HKEY_CURRENT_USER\Software").Nodes
@@ -277,13 +287,15 @@ Public Class PcRegistryCTests
     End Sub
 
     <Fact>
-    Public Sub EscOrAnUnchangedNameKeepsTheKeyAndTheValue()
+    Public Sub EscAnUnchangedOrAnEmptiedNameKeepsTheKeyAndTheValue()
         Dim f = Start()
         Try
             Dim vKey = SelectKey(f, "HKEY_CURRENT_USER\Console")
             f.mnuEditNewType1.PerformClick()
             Assert.False(RenameValue(f, "새 값 #1", Nothing))
             Assert.Equal("Console", RenameKey(f, vKey, Nothing))
+            Assert.True(RenameValue(f, "새 값 #1", ""))
+            Assert.Equal("Console", RenameKey(f, vKey, ""))
             SelectKey(f, "HKEY_CURRENT_USER\Network")
             SelectKey(f, "HKEY_CURRENT_USER\Console")
             Assert.Equal({"(기본값)", "새 값 #1"}, Names(f))

@@ -320,6 +320,12 @@ Public Class DorreVikTests
                             Dim d = DirectCast(f, Dns.frmNewHinfo)
                             d.txtHost.Text = "srv" : d.txtCPU.Text = "x86" : d.txtOS.Text = "Linux" : d.btnOk.PerformClick()
                         End Sub)
+            ' An empty host gives the record to the parent domain, as the label says.
+            OtherRecord(vMain, "HINFO(호스트정보)",
+                        Sub(f)
+                            Dim d = DirectCast(f, Dns.frmNewHinfo)
+                            d.txtCPU.Text = "arm" : d.txtOS.Text = "BSD" : d.btnOk.PerformClick()
+                        End Sub)
             OtherRecord(vMain, "MX(메일 교환기)",
                         Sub(f)
                             Dim d = DirectCast(f, Dns.frmNewMX)
@@ -328,7 +334,7 @@ Public Class DorreVikTests
                             d.txtDName.Text = "mail.example.com" : d.btnOk.PerformClick()
                         End Sub)
             Assert.Equal({"ftp|호스트(A)|10.0.0.9", "files|별칭(CNAME)|ftp.example.com", "srv|HINFO(호스트 정보)|x86, Linux",
-                          "lists|MX(메일 교환기)|[20] mail.example.com"}, Records(vMain))
+                          Parent & "|HINFO(호스트 정보)|arm, BSD", "lists|MX(메일 교환기)|[20] mail.example.com"}, Records(vMain))
         Finally
             Quit()
         End Try
@@ -341,6 +347,16 @@ Public Class DorreVikTests
             NewZone(vMain, 0, "example.com")
             AddHost(vMain, "www", "10.0.0.2", "www 호스트 레코드를 올바르게 만들었습니다.")
             AddHost(vMain, "www", "10.0.0.3", "www.example.com 호스트 레코드를 만들수 없습니다." & vbNewLine & "레코드가 이미 존재합니다.")
+            ' A cleared address, or one whose parts are not numbers, leaves 확인 off.
+            Modal(Sub() vMain.emenuNewHost.PerformClick(),
+                  Sub(f)
+                      Dim d = DirectCast(f, Dns.frmNewHost)
+                      d.txtHost.Text = "ftp" : d.txtIP.Text = "10.0.0.4" : d.txtIP.Text = ""
+                      Assert.False(d.btnOk.Enabled)
+                      d.txtIP.Text = "a.b.c.d"
+                      Assert.False(d.btnOk.Enabled)
+                      d.btnCancel.PerformClick()
+                  End Sub)
             Modal(Sub() vMain.emenuNewMX.PerformClick(),
                   Sub(f)
                       Dim d = DirectCast(f, Dns.frmNewMX)

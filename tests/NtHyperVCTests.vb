@@ -47,6 +47,17 @@ Public Class NtHyperVCTests
                   End Sub)
             Assert.Equal(1, vMain.lvLevel1.Items.Count)
             Assert.Equal("꺼짐", Item(vMain, "Web").SubItems(1).Text)
+            ' A click on 요약 from the name page goes through the pages between, as Next does.
+            Modal(Sub() vMain.mnuActionNewCom.PerformClick(),
+                  Sub(f)
+                      Dim vNew = DirectCast(f, Hv.frmNew)
+                      vNew.btnNext.PerformClick()
+                      vNew.txtStep2Name.Text = "Db"
+                      Raise(vNew.dgLeft, "CellContentClick", New DataGridViewCellEventArgs(0, 6))
+                      Assert.Equal("Db.vhd", vNew.txtStep5AName.Text)
+                      vNew.btnOk.PerformClick()
+                  End Sub)
+            Assert.Equal(2, vMain.lvLevel1.Items.Count)
         Finally
             Hv.My.MyProject.Forms.mdiMain.Dispose()
         End Try
@@ -125,6 +136,9 @@ Public Class NtHyperVCTests
                       vNew.txtStep2Name.Text = "Web"
                       vNew.btnNext.PerformClick()
                       vNew.txtStep3.Text = "7"
+                      vNew.btnNext.PerformClick()
+                      Assert.True(vNew.panStep3.Visible)
+                      vNew.txtStep3.Text = "99999999999"
                       vNew.btnNext.PerformClick()
                       Assert.True(vNew.panStep3.Visible)
                       vNew.txtStep3.Text = "65535"

@@ -73,6 +73,15 @@ Public Class TortaToTests
               End Sub)
     End Sub
 
+    ' The message a click answers with, or Nothing when it shows none.
+    Private Function Refusal(ByVal action As Action) As String
+        Try
+            Return MsgAnswer(action)
+        Catch ex As Exception When ex.Message = "no dialog opened"
+            Return Nothing
+        End Try
+    End Function
+
     Private Sub Reserve(ByVal vMain As Dhcp.frmMain, ByVal vScope As String, ByVal vName As String, ByVal vIP As String)
         Select_(vMain, "IPv4", "범위 [" & vScope & "]", "예약")
         Modal(Sub() vMain.jmenuProm.PerformClick(),
@@ -151,7 +160,7 @@ Public Class TortaToTests
     End Sub
 
     <Fact>
-    Public Sub NewIPv4ScopeWizardRefusesABlankInvertedOrTakenRange()
+    Public Sub NewIPv4ScopeWizardRefusesABlankInvertedOrTakenRangeButTakesOneAcrossSubnets()
         Dim vMain = Start()
         Try
             NewScopeV4(vMain, "First", "10.0.0.1", "10.0.0.50")
@@ -169,6 +178,12 @@ Public Class TortaToTests
                       w.ipStart.Text = "10.0.0.1" : w.ipEnd.Text = "10.0.0.90"
                       vSaid.Add(MsgAnswer(Sub() w.btnNext.PerformClick()))
                       Assert.True(w.panStep3.Visible)
+                      ' Addresses are compared whole: a range and an exclusion may cross a third octet.
+                      w.ipStart.Text = "10.0.1.200" : w.ipEnd.Text = "10.0.2.10"
+                      Assert.Null(Refusal(Sub() w.btnNext.PerformClick()))
+                      w.ipStep4Start.Text = "10.0.1.250" : w.ipStep4End.Text = "10.0.2.5"
+                      Assert.Null(Refusal(Sub() w.btnStep4Add.PerformClick()))
+                      Assert.Equal(1, w.lstStep4IP.Items.Count)
                       w.btnCancel.PerformClick()
                   End Sub)
             Assert.Equal({"범위 이름을 입력하세요.", "주소 범위와 마스크를 입력하십시오.",

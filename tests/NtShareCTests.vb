@@ -83,6 +83,8 @@ Public Class NtShareCTests
                                 CType(o, Nt.frmOffSet).rdo2.Checked = True
                                 CType(o, Nt.frmOffSet).btnOk.PerformClick()
                             End Sub)
+                      ' Back to the folder and forward again keeps the offline choice.
+                      w.btnBack.PerformClick() : w.btnNext.PerformClick()
                       w.btnNext.PerformClick()
                       w.rdoStep4B.Checked = True
                       w.btnNext.PerformClick()

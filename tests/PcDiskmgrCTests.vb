@@ -147,8 +147,11 @@ Public Class PcDiskmgrCTests
                   End Sub)
             Modal(Sub() f.mnuActionVHDcnn.PerformClick(),
                   Sub(d)
-                      CType(d, Dk.frmDiskmgrVHDcnn).txtDir.Text = "C:\vhd\disk2.vhd"
-                      CType(d, Dk.frmDiskmgrVHDcnn).btnOk.PerformClick()
+                      Dim c = CType(d, Dk.frmDiskmgrVHDcnn)
+                      c.txtDir.Text = "C:\vhd\disk2.vhd" : c.txtDir.Text = ""
+                      Assert.False(c.btnOk.Enabled)
+                      c.txtDir.Text = "C:\vhd\disk2.vhd"
+                      c.btnOk.PerformClick()
                   End Sub)
             Assert.Equal(4, f.dgDisk.Rows.Count)
             For i = 2 To 3

@@ -261,6 +261,7 @@ Public Class DorreVikTests
                             Sub(g)
                                 Dim n = DirectCast(g, Dns.frmPropNSEdit)
                                 Assert.Equal("ns1.example.com", n.txtHname.Text)
+                                n.lstIP.SelectedIndex = 0 : n.btnDel.PerformClick()
                                 n.txtIP.Text = "10.0.0.11" : n.btnAdd.PerformClick() : n.btnOk.PerformClick()
                             End Sub)
                       p.lvP3List.Items(0).Selected = False
@@ -268,7 +269,7 @@ Public Class DorreVikTests
                       p.btnP3Del.PerformClick()
                       p.btnOk.PerformClick()
                   End Sub)
-            Assert.Equal({"5|PTR(포인터)|pc5.example.com", "ns1.example.com|NS(이름 서버)|10.0.0.1,10.0.0.11"}, Records(vMain))
+            Assert.Equal({"5|PTR(포인터)|pc5.example.com", "ns1.example.com|NS(이름 서버)|10.0.0.11"}, Records(vMain))
             vMain.tvLeft.SelectedNode = Folder(vMain, 1)
             Assert.Equal({"0.0.10.in-addr.arpa|표준 주 영역|일시 중지됨"}, Rows(vMain.lvLevel1))
         Finally

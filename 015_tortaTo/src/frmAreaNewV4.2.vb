@@ -196,33 +196,33 @@ Partial Public Class frmAreaNewV4
             Dim vStartIP As String = ipStep4Start.Text
             Dim vEndIP As String = ipStep4End.Text
 
-            Dim vStartMacIP As Long
-            Dim vEndMacIP As Long
-            Dim vExStartMacIP As Long
-            Dim vExEndMacIP As Long
+            Dim vExStart As Long
+            Dim vExEnd As Long
+            Dim vScopeStart As Long
+            Dim vScopeEnd As Long
 
-            Dim vExStartIP As String = ipStart.Text
-            Dim vExEndIP As String = ipEnd.Text
+            Dim vScopeStartIP As String = ipStart.Text
+            Dim vScopeEndIP As String = ipEnd.Text
 
-            vExStartMacIP = funIPToLong(vExStartIP)
-            vExEndMacIP = funIPToLong(vExEndIP)
+            vScopeStart = funIPToLong(vScopeStartIP)
+            vScopeEnd = funIPToLong(vScopeEndIP)
 
-            vStartMacIP = funIPToLong(vStartIP)
-            vEndMacIP = funIPToLong(vEndIP)
+            vExStart = funIPToLong(vStartIP)
+            vExEnd = funIPToLong(vEndIP)
 
             ' The exclusion's start and end must both fall inside the scope range entered on step
             ' 3, and the start may not come after the end.
-            If vStartMacIP < vExStartMacIP Or vStartMacIP > vExEndMacIP Then
+            If vExStart < vScopeStart Or vExStart > vScopeEnd Then
                 MsgBox("IP 주소 범위가 전체 범위에 포함되지 않습니다.", MsgBoxStyle.Exclamation, "DHCP")
                 Exit Sub
             End If
 
-            If vEndMacIP < vExStartMacIP Or vEndMacIP > vExEndMacIP Then
+            If vExEnd < vScopeStart Or vExEnd > vScopeEnd Then
                 MsgBox("IP 주소 범위가 전체 범위에 포함되지 않습니다.", MsgBoxStyle.Exclamation, "DHCP")
                 Exit Sub
             End If
 
-            If vStartMacIP > vEndMacIP Then
+            If vExStart > vExEnd Then
                 MsgBox("주어진 IP 주소 범위가 잘못되었습니다.", MsgBoxStyle.Exclamation, "DHCP")
                 Exit Sub
             End If

@@ -9,13 +9,13 @@ Public Class frmDisplayPropList
         If lstList.Items.Count < 1 Then Exit Sub
         ' DialogResult stays unset, so the dialog stays open.
         If lstList.SelectedIndex < 0 Then Exit Sub
-        Dim Temp As String = lstList.SelectedItem
-        Dim Str() As String
-        Str = Split(Temp, ",")
+        Dim vMode As String = lstList.SelectedItem
+        Dim vFields() As String
+        vFields = Split(vMode, ",")
         ' Index 2 is the refresh rate and 1 the colour depth, matching the Load order.
-        frmDisplayProp.comMonitor.SelectedItem = Str(2)
-        frmDisplayProp.comMonColor.SelectedItem = Str(1)
-        pAdaptProp2 = Temp
+        frmDisplayProp.comMonitor.SelectedItem = vFields(2)
+        frmDisplayProp.comMonColor.SelectedItem = vFields(1)
+        pAdaptProp2 = vMode
 
         Me.DialogResult = Windows.Forms.DialogResult.OK
     End Sub
@@ -26,23 +26,18 @@ Public Class frmDisplayPropList
 
         Call lstList.Items.Clear()
 
-        Dim AAA() As String = {"1900x1200", "1680x1050", "1600x1200", "1600x900", "1440x900", "1280x1024", "1152x864", "1024x768", "800x600"}
+        Dim vSizes() As String = {"1900x1200", "1680x1050", "1600x1200", "1600x900", "1440x900", "1280x1024", "1152x864", "1024x768", "800x600"}
 
-        Dim Ac() As String = {"59Hz", "60Hz"}
+        Dim vRates() As String = {"59Hz", "60Hz"}
 
-        Dim Bc() As String = {"트루 컬러(32비트)", "하이 컬러(16비트)", "256색"}
+        Dim vColors() As String = {"트루 컬러(32비트)", "하이 컬러(16비트)", "256색"}
 
-        Dim AA, BB, CC As Integer
-        AA = AAA.Length
-        BB = Bc.Length
-        CC = Ac.Length
-
-        For X = 0 To CInt(AA - 1)
-            For C = 0 To BB - 1
-                For V = 0 To CC - 1
+        For X = 0 To vSizes.Length - 1
+            For C = 0 To vColors.Length - 1
+                For V = 0 To vRates.Length - 1
                     ' Entries read "resolution,colour,refresh", 9 x 3 x 2 = 54 in all. No label
                     ' may contain a comma, since OK splits on it.
-                    Call lstList.Items.Add(AAA(X) & "," & Bc(C) & "," & Ac(V))
+                    Call lstList.Items.Add(vSizes(X) & "," & vColors(C) & "," & vRates(V))
                 Next V
             Next C
         Next X

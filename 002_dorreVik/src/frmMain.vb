@@ -684,11 +684,11 @@ Public Class frmMain
                             Dim vTrace As TreeNode = tvLeft.SelectedNode
                             Dim vpre As String = vTrace.Name
                             Dim vItem As ListViewItem = lvlevel2.SelectedItems(0)
-                            Dim vItZzam As String = vItem.SubItems(1).Text
+                            Dim vKind As String = vItem.SubItems(1).Text
                             pidx = vTrace.Name
                             pName = vTrace.Text
                             '--> 각자의 속성 다르게
-                            Select Case vItZzam
+                            Select Case vKind
                                 Case "SOA(권한 시작)"
                                     pTab = 1
                                     If vTrace.Parent.Text = "정방향 조회 영역" Then

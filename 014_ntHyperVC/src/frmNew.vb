@@ -102,8 +102,7 @@ Public Class frmNew
         vStepN = vTo
         vAryPanel(vStepN).Visible = True
         subButtonCheck(vAryPanel.Length)
-        ' A jump straight to the summary skips the refresh in funDataCheck, so the summary is
-        ' rebuilt here.
+        ' The summary is rebuilt on arrival, also when the click came from the summary itself.
         If vStepN = 6 Then subAnaly()
 
     End Sub

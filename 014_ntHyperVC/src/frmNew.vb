@@ -102,8 +102,6 @@ Public Class frmNew
         vStepN = vTo
         vAryPanel(vStepN).Visible = True
         subButtonCheck(vAryPanel.Length)
-        ' The summary is rebuilt on arrival, also when the click came from the summary itself.
-        If vStepN = 6 Then subAnaly()
 
     End Sub
 

@@ -195,20 +195,10 @@ Partial Public Class frmAreaNewV4
         If Trim(Replace(ipStep4Start.Text, ".", "")) <> "" And Trim(Replace(ipStep4End.Text, ".", "")) <> "" Then
             Dim vStartIP As String = ipStep4Start.Text
             Dim vEndIP As String = ipStep4End.Text
-
-            Dim vExStart As Long
-            Dim vExEnd As Long
-            Dim vScopeStart As Long
-            Dim vScopeEnd As Long
-
-            Dim vScopeStartIP As String = ipStart.Text
-            Dim vScopeEndIP As String = ipEnd.Text
-
-            vScopeStart = funIPToLong(vScopeStartIP)
-            vScopeEnd = funIPToLong(vScopeEndIP)
-
-            vExStart = funIPToLong(vStartIP)
-            vExEnd = funIPToLong(vEndIP)
+            Dim vExStart As Long = funIPToLong(vStartIP)
+            Dim vExEnd As Long = funIPToLong(vEndIP)
+            Dim vScopeStart As Long = funIPToLong(ipStart.Text)
+            Dim vScopeEnd As Long = funIPToLong(ipEnd.Text)
 
             ' The exclusion's start and end must both fall inside the scope range entered on step
             ' 3, and the start may not come after the end.

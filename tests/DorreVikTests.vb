@@ -211,6 +211,16 @@ Public Class DorreVikTests
                       p.tabMain.SelectedTab = p.tabP3
                       AddNameServer(p.btnP3Add, "ns1.example.com", "10.0.0.1")
                       AddNameServer(p.btnP3Add, "ns2.example.com", "10.0.0.2")
+                      ' Both a server name and an address are needed, in either order.
+                      Modal(Sub() p.btnP3Add.PerformClick(),
+                            Sub(g)
+                                Dim n = DirectCast(g, Dns.frmPropNSEdit)
+                                n.txtIP.Text = "10.0.0.3" : n.btnAdd.PerformClick()
+                                Assert.False(n.btnOk.Enabled)
+                                n.txtHname.Text = "ns3.example.com"
+                                Assert.True(n.btnOk.Enabled)
+                                n.btnCancel.PerformClick()
+                            End Sub)
                       p.btnOk.PerformClick()
                   End Sub)
             Assert.Equal({"ns1.example.com|NS(이름 서버)|10.0.0.1", "ns2.example.com|NS(이름 서버)|10.0.0.2"}, Records(vMain))

@@ -40,6 +40,7 @@ Public Class frmPropNSEdit
                 Next
             End If
         End If
+        Call subOkCheck()
     End Sub
 
 
@@ -142,10 +143,9 @@ Public Class frmPropNSEdit
         End If
     End Sub
 
-    Private Sub subOkCheck()
-        ' OK is disabled only when no address is listed and a host name is typed; an empty host
-        ' name leaves it enabled.
-        If lstIP.Items.Count < 1 And Trim(txtHname.Text) <> "" Then
+    Private Sub subOkCheck() Handles txtHname.TextChanged
+        ' OK is disabled while no address is listed or the host name is empty; the dialog needs both.
+        If lstIP.Items.Count < 1 Or Trim(txtHname.Text) = "" Then
             btnOk.Enabled = False
         Else
             btnOk.Enabled = True

@@ -165,6 +165,13 @@ Public Class NtIISCTests
             Assert.Equal(1, f.tvLeft.Nodes(0).Nodes(1).Nodes.Count)
             Assert.Null(SiteRow(f, "My Site"))
             Assert.Equal(1, f.lvSite.Items.Count)
+
+            ' A site added after a removal keeps its feature pages to itself.
+            AddWeb(f, "W2")
+            OpenFeature(f, Site(f, "W2"), 23)
+            f.txtWeb23Size.Text = "1024"
+            LeaveAndReopen(f, Site(f, "W2"), 23)
+            Assert.Equal("1024", f.txtWeb23Size.Text)
         Finally
             EndAll()
         End Try

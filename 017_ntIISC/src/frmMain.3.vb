@@ -229,6 +229,10 @@ Partial Public Class frmMain
 
             ' The view is shared by every handler, so the filter is cleared after each use.
             vdgView.RowFilter = ""
+            ' The rows after the removed site move up, so each row's idx is its position again.
+            For vi = 0 To vdgView.Table.Rows.Count - 1
+                vdgView.Table.Rows(vi)("idx") = vi
+            Next
 
             ' The parent is captured before Remove, because the removed node no longer has one.
             ' Selecting the parent leaves the tree with a valid selection.
@@ -261,6 +265,9 @@ Partial Public Class frmMain
             End If
 
             vdgView.RowFilter = ""
+            For vi = 0 To vdgView.Table.Rows.Count - 1
+                vdgView.Table.Rows(vi)("idx") = vi
+            Next
 
             vPnode = tvLeft.SelectedNode.Parent
             tvLeft.SelectedNode.Remove()

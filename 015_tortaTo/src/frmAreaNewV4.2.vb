@@ -112,8 +112,8 @@ Partial Public Class frmAreaNewV4
 
             vTmpArrStart = Split(vDhcpStart, ".")
             vTmpArrEnd = Split(vDHCPEnd, ".")
-            ' Both addresses must split into exactly four dotted parts before individual octets
-            ' are indexed below.
+            ' Both addresses must split into exactly four dotted parts before they are compared
+            ' below.
             If vTmpArrStart.Length <> 4 Or vTmpArrStart.Length <> vTmpArrEnd.Length Then
                 MsgBox("올바른 주소 범위와 마스크를 입력하십시오.", MsgBoxStyle.Exclamation, "DHCP")
                 Exit Sub
